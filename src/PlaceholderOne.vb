@@ -1,0 +1,6 @@
+''' <summary>
+''' Has no members; only what Object provides is available.
+''' </summary>
+Public Class PlaceholderOne
+
+End Class
