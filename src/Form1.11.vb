@@ -77,6 +77,8 @@ Partial Public Class Form1
         ValoresPrimariosToolStripMenuItem.ToolTipText = "Seleccionar Valores Primarios"
         ValoresPrimariosToolStripMenuItem1.Text = "Valores Primarios"
         ValoresPrimariosToolStripMenuItem1.ToolTipText = "Seleccionar Valores Primarios"
+        ValoresSecundariosToolStripMenuItem.Text = "Valores Secundarios"
+        ValoresSecundariosToolStripMenuItem.ToolTipText = "Seleccionar Valores Secundarios"
         ValoresSecundariosToolStripMenuItem1.Text = "Valores Secundarios"
         ValoresSecundariosToolStripMenuItem1.ToolTipText = "Seleccionar Valores Secundarios"
         FondoBlancoToolStripMenuItem.Text = "Fondo Blanco"

@@ -63,7 +63,7 @@ Partial Public Class Form1
 
         'REALIZAR CALCULOS PARA SIEMENS
         If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "NORMAL INVERSA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR NORMAL INVERSA ANSI SIEMENS
             '!T =8.934078 / (!F305 ^ 2.0938 - 1) + 0.17966
             '!D =!T * !F302
@@ -71,7 +71,7 @@ Partial Public Class Form1
         End If
         '----------------PARA INVERSA CORTA ANSI SIEMENS---------------
         If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "INVERSA CORTA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR INVERSA CORTA ANSI SIEMENS
             '!T =(0.2663/(!F305^1.2969-1))+0.03393
             '!D =!T * !F302
@@ -80,7 +80,7 @@ Partial Public Class Form1
 
         '----------------PARA INVERSA LARGA EN ANSI SIEMENS-------------
         If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "INVERSA LARGA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR INVERSA LARGA ANSI SIEMENS
             '!T =(5.6143/(!F305-1))+2.18592
             '!D =!T * !F302
@@ -89,7 +89,7 @@ Partial Public Class Form1
 
         '--------PARA MODERADAMENTE INVERSA EN ANSI SIEMENS-------------
         If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MODERAD. INVERSA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR MODERADAMENTE INVERSA ANSI SIEMENS
             '!T =(0.0103/(!F305^0.02-1))+0.0228
             '!D =!T * !F302
@@ -98,7 +98,7 @@ Partial Public Class Form1
 
         '---------PARA MUY INVERSA EN ANSI SIEMENS---------------
         If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MUY INVERSA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR MUY INVERSA ANSI SIEMENS
             '!T =(3.922/(!F305^2-1))+0.0982
             '!D =!T * !F302
@@ -107,7 +107,7 @@ Partial Public Class Form1
 
         '---------PARA EXTREMADAMENTE INVERSA EN ANSI SIEMENS---------------
         If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR EXTREMADAMENTE INVERSA ANSI SIEMENS
             '!T =(5.64/(!F305^2-1))+0.02434
             '!D =!T * !F302
@@ -116,7 +116,7 @@ Partial Public Class Form1
 
         '--------PARA INVERSA DEFINIDA EN ANSI SIEMENS---------------
         If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "INVERSA DEFINIDA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR INVERSA DEFINIDA ANSI SIEMENS
             '!T =(0.4797/((!F305^1.5625)-1))+0.21359
             '!D =!T * !F302
@@ -125,7 +125,7 @@ Partial Public Class Form1
 
         '-------PARA NORMAL INVERSA EN IEC SIEMENS------------------
         If OPCION_SIEMENS = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "NORMAL INVERSA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             ''CALCULAR NORMAL INVERSA EN IEC SIEMENS
             '!T =(0.140/(!F305^0.02-1))
             '!D =!T * !F302
@@ -134,7 +134,7 @@ Partial Public Class Form1
 
         '-----------PARA INVERSA CORTA EN IEC SIEMENS---------------
         If OPCION_SIEMENS = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA CORTA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR INVERSA CORTA EN IEC SIEMENS
             '!T =(13.50/(!F305^1-1))
             '!D =!T * !F302
@@ -143,7 +143,7 @@ Partial Public Class Form1
 
         '-------PARA EXTREMADAMENTE INVERSA EN IEC SIEMENS---------------
         If OPCION_SIEMENS = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR EXTREMADAMENTE INVERSA EN IEC SIEMENS
             '!T =(80.0/(!F305^2-1))
             '!D =!T * !F302
@@ -152,7 +152,7 @@ Partial Public Class Form1
 
         '------PARA INVERSA LARGA EN IEC SIEMENS---------------
         If OPCION_SIEMENS = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA LARGA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR INVERSA LARGA EN IEC SIEMENS
             '!T =(120.0/(!F305^1-1))
             '!D =!T * !F302
@@ -163,7 +163,7 @@ Partial Public Class Form1
 
         '------PARA MODERADAMENTE INVERSA EN IEEE SCHNEIDER--------------
         If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEEE" And ComboBox2.Text = "INVERSA MODERADA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR MODERADAMENTE INVERSA EN IEEE SCHNEIDER
             '!T =((0.01/(!F305^0.02-1))+0.023)*(!F302/0.241)
             '!D =!T
@@ -172,7 +172,7 @@ Partial Public Class Form1
 
         '-------PARA MUY INVERSA EN IEEE SCHNEIDER---------------------
         If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEEE" And ComboBox2.Text = "MUY INVERSA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR MUY INVERSA EN IEEE SCHNEIDER
             '!T =((3.922/(!F305^2-1))+0.098)*(!F302/0.138)
             '!D =!T
@@ -181,7 +181,7 @@ Partial Public Class Form1
 
         '--------PARA EXTREMADAMENTE INVERSA EN IEEE SCHNEIDER--------------
         If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEEE" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR EXTRADAMENTE INVERSA EN IEEE SCHNEIDER
             '!T =((5.64/(!F305^2-1))+0.02434)*(!F302/0.081)
             '!D =!T
@@ -190,7 +190,7 @@ Partial Public Class Form1
 
         '----------PARA INV IEC SC ---------------------------------
         If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA/A" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR INVERSA EN IEC SCHNEIDER
             '!T =((0.14/(!F305^0.02-1))*(!F302/2.970)
             '!D =!T
@@ -199,7 +199,7 @@ Partial Public Class Form1
 
         '-----------PARA MUY INVERSA EN IEC SC-----------------------
         If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "MUY INVERSA/B" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR MUY INVERSA EN IEC SCHNEIDER
             '!T =((13.5/N(!F305-1))*(!F302/1.5)
             '!D =!T
@@ -208,7 +208,7 @@ Partial Public Class Form1
 
         '----------PARA LARGO TIEMPO INV IEC SC---------------------------------
         If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA LARGA/B" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR INVERSA LARGA EN IEC SCHNEIDER
             '!T =((120/(!F305-1))*(!F302/13.33)
             '!D =!T
@@ -217,7 +217,7 @@ Partial Public Class Form1
 
         '-------------PARA EXTREMADAMENTE INVERSA EN IEC SC-------------------------
         If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "EXTREMADAMENTE INVERSA/C" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR EXTREMADAMENTE INVERSA EN IEC SCHNEIDER
             '!T =((80/(!F305^2-1))*(!F302/0.808)
             '!D =!T
@@ -226,7 +226,7 @@ Partial Public Class Form1
 
         '-------PARA ULTRA INVERSA---------------------------------
         If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "ULTRA INVERSA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR ULTRA INVERSA EN IEC SCHNEIDER
             '!T =((315.2/(!F305^2.5-1))*!F302
             '!D =!T
@@ -238,7 +238,7 @@ Partial Public Class Form1
 
         '-----------PARA IAC INVERSA IAC SC ----------------------
         If OPCION_SCHNEIDER = True And ComboBox1.Text = "IAC" And ComboBox2.Text = "INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR INVERSA EN IAC SCHNEIDER
             '!T =((0.863/(!F305-0.8))+(-0.418/(!F305-0.8)^2)+(0.195/(!F305-0.8)^3)+0.208)*(!F302/0,297)
             '!D =!T
@@ -247,7 +247,7 @@ Partial Public Class Form1
 
         '-----------PARA MUY INVERSA EN IAC SC-----------------------
         If OPCION_SCHNEIDER = True And ComboBox1.Text = "IAC" And ComboBox2.Text = "MUY INVERSA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR MUY INVERSA EN IAC SCHNEIDER
             '!T =((0.795/(!F305-0.1))+(-1.288/(!F305-0.1)^2)+(7.958/(!F305-0.1)^3)+0.090)*(!F302/0,165)
             '!D =!T
@@ -256,7 +256,7 @@ Partial Public Class Form1
 
         '-------PARA EXTREMADAMENTE INVERSA EN IAC SC---------------------------------
         If OPCION_SCHNEIDER = True And ComboBox1.Text = "IAC" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" _
-         AndAlso CheckBox1.Checked = True Then
+         AndAlso CheckBox2.Checked = True Then
             'CALCULAR EXTREMADAMENTE INVERSA EN IAC SCHNEIDER
             '!T =((0.638/(!F305-0.62))+(1.787/(!F305-0.62)^2)+(0.246/(!F305-0.62)^3)+0.004)*(!F302/0,092)
             '!D =!T
@@ -268,67 +268,67 @@ Partial Public Class Form1
         'PARA CALCULOS SEL
         '----------------PARA U1-MODERADAMENTE INVERSA US-------------
         If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U1-MODERAD. INVERSA" _
-           AndAlso CheckBox1.Checked = True Then
+           AndAlso CheckBox2.Checked = True Then
             'CALCULAR U1-MODERADAMENTE INVERSA EN CURVAS US 
             Y2T = (0.0104 / (SP2 ^ 0.02 - 1) + 0.0226) * TIEMPO_MULTIPLICADOR
         End If
 
         '----------------PARA U2-INVERSA US-------------
         If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U2-INVERSA" _
-           AndAlso CheckBox1.Checked = True Then
+           AndAlso CheckBox2.Checked = True Then
             'CALCULAR U2-INVERSA EN CURVAS US 
             Y2T = (5.95 / ((SP2 ^ 2) - 1) + 0.18) * TIEMPO_MULTIPLICADOR
         End If
 
         '----------------PARA U3-MUY INVERSA US-------------
         If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U3-MUY INVERSA" _
-           AndAlso CheckBox1.Checked = True Then
+           AndAlso CheckBox2.Checked = True Then
             'CALCULAR U3-MUY INVERSA EN CURVAS US 
             Y2T = (3.88 / (SP2 ^ 2 - 1) + 0.0963) * TIEMPO_MULTIPLICADOR
         End If
 
         '----------------PARA U4-EXTREM. INVERSA US-------------
         If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U4-EXTREM. INVERSA" _
-           AndAlso CheckBox1.Checked = True Then
+           AndAlso CheckBox2.Checked = True Then
             'CALCULAR U4-EXTREM. INVERSA EN CURVAS US 
             Y2T = (5.67 / (SP2 ^ 2 - 1) + 0.0352) * TIEMPO_MULTIPLICADOR
         End If
         '----------------PARA U5-CORTO TIEMPO INVERSA US-------------
         If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U5-CORTO TIEMPO INVERSA" _
-           AndAlso CheckBox1.Checked = True Then
+           AndAlso CheckBox2.Checked = True Then
             'CALCULAR U5-CORTO TIEMPO INVERSA EN CURVAS US 
             Y2T = (0.00342 / (SP2 ^ 0.02 - 1) + 0.00262) * TIEMPO_MULTIPLICADOR
         End If
         '----------------PARA C1-ESTANDARD INVERSA IEC-------------
         If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C1-ESTANDARD INVERSA" _
-           AndAlso CheckBox1.Checked = True Then
+           AndAlso CheckBox2.Checked = True Then
             'CALCULAR C1-ESTANDARD INVERSA EN CURVAS IEC 
             Y2T = (0.14 / (SP2 ^ 0.02 - 1)) * TIEMPO_MULTIPLICADOR
         End If
         '--------PARA C2-MUY INVERSA IEC-------------
         If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C2-MUY INVERSA" _
-           AndAlso CheckBox1.Checked = True Then
+           AndAlso CheckBox2.Checked = True Then
             'CALCULAR C2-MY INVERSA EN CURVAS IEC 
             Y2T = (13.5 / (SP2 - 1)) * TIEMPO_MULTIPLICADOR
         End If
 
         '------PARA C3-EXTREM. INVERSA IEC CURVA--------------------
         If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C3-EXTREM. INVERSA" _
-           AndAlso CheckBox1.Checked = True Then
+           AndAlso CheckBox2.Checked = True Then
             'CALCULAR C3-EXTREM. INVERSA EN CURVAS IEC 
             Y2T = (80.0 / (SP2 ^ 2 - 1)) * TIEMPO_MULTIPLICADOR
         End If
 
         '-----PARA C4-LARGO TIEMPO INVERSA IEC CURVA----------
         If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C4-LARGO TIEMPO INVERSA" _
-           AndAlso CheckBox1.Checked = True Then
+           AndAlso CheckBox2.Checked = True Then
             'CALCULAR C4-LARGO TIEMPO INVERSA EN CURVAS IEC 
             Y2T = (120.0 / (SP2 ^ 1 - 1)) * TIEMPO_MULTIPLICADOR
         End If
 
         '------PARA C5-CORTO TIEMPO INVERSA IEC CURVA------------------
         If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C5-CORTO TIEMPO INVERSA" _
-           AndAlso CheckBox1.Checked = True Then
+           AndAlso CheckBox2.Checked = True Then
             'CALCULAR C5-CORTO TIEMPO INVERSA EN CURVAS IEC 
             Y2T = (0.05 / (SP2 ^ 0.04 - 1)) * TIEMPO_MULTIPLICADOR
         End If
@@ -340,7 +340,7 @@ Partial Public Class Form1
         'Multiplicar el Time Multiplier(T) por ese factor (14*K-5)/9
         'Correción del Time Multiplier(T) según la constante K
         If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" _
-           AndAlso CheckBox1.Checked = True Then
+           AndAlso CheckBox2.Checked = True Then
             'CALCULAR EXTREMADAMENTE INVERSA ANSI ABB 
             Y2T = (((6.407 / (SP2 ^ 2 - 1) + 0.025)) * (((14 * TIEMPO_MULTIPLICADOR - 5) / 9)))
 
@@ -348,77 +348,77 @@ Partial Public Class Form1
 
         '---------PARA MUY INVERSA EN ANSI ABB---------------
         If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MUY INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR MUY INVERSA ANSI ABB 
             Y2T = ((2.855 / (SP2 ^ 2 - 1) + 0.0712)) * (((14 * TIEMPO_MULTIPLICADOR - 5) / 9))
         End If
 
         '-----------PARA INVERSA ANSI ABB ------------
         If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR INVERSA ANSI ABB 
             Y2T = ((0.0086 / (SP2 ^ 0.02 - 1) + 0.0185)) * (((14 * TIEMPO_MULTIPLICADOR - 5) / 9))
         End If
 
         '------PARA CORTO TIEMPO INVERSA ANSI ABB--------------
         If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "CORTO TIEMPO INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR CORTO TIEMPO INVERSA ANSI ABB 
             Y2T = ((0.00172 / (SP2 ^ 0.02 - 1) + 0.0037)) * (((14 * TIEMPO_MULTIPLICADOR - 5) / 9))
         End If
 
         '------PARA CORTO TIEMPO EXTREM INVERSA ANSI ABB--------------
         If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "CORTO TIEMPO EXTREM INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR CORTO TIEMPO EXTREM INVERSA ANSI ABB 
             Y2T = ((1.281 / (SP2 ^ 2 - 1) + 0.005)) * (((14 * TIEMPO_MULTIPLICADOR - 5) / 9))
         End If
 
         '------PARA LARGO TIEMPO MUY INVERSA ANSI ABB------------
         If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "LARGO TIEMPO MUY INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR LARGO TIEMPO MUY INVERSA ANSI ABB 
             Y2T = ((28.55 / (SP2 ^ 2 - 1) + 0.712)) * (((14 * TIEMPO_MULTIPLICADOR - 5) / 9))
         End If
 
         '------PARA LARGO TIEMPO EXTREM INVERSA ANSI ABB------------
         If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "LARGO TIEMPO EXTREM INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR LARGO TIEMPO EXTREM INVERSA ANSI ABB 
             Y2T = ((64.07 / (SP2 ^ 2 - 1) + 0.25)) * (((14 * TIEMPO_MULTIPLICADOR - 5) / 9))
         End If
 
         '------PARA LARGO TIEMPO INVERSA ANSI ABB---------------
         If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "LARGO TIEMPO INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR LARGO TIEMPO INVERSA ANSI ABB 
             Y2T = ((0.086 / (SP2 ^ 0.02 - 1) + 0.185)) * (((14 * TIEMPO_MULTIPLICADOR - 5) / 9))
         End If
 
         '-------PARA EXTREMADAMENTE INVERSA EN IEC ABB---------------
         If OPCION_ABB = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR EXTREMADAMENTE INVERSA IEC ABB 
             Y2T = (80.0 / (SP2 ^ 2 - 1)) * TIEMPO_MULTIPLICADOR
         End If
 
         '------PARA MUY INVERSA EN IEC ABB---------------
         If OPCION_ABB = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "MUY INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR MUY INVERSA IEC ABB 
             Y2T = (13.5 / (SP2 - 1)) * TIEMPO_MULTIPLICADOR
         End If
 
         '----------PARA INVERSA IEC ABB---------------------------------
         If OPCION_ABB = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR IEC ABB 
             Y2T = (0.14 / (SP2 ^ 0.02 - 1)) * TIEMPO_MULTIPLICADOR
         End If
 
         '----------PARA LARGO TIEMPO INVERSA IEC ABB---------------------------------
         If OPCION_ABB = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "LARGO TIEMPO INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR LARGO TIEMPO INVERSA IEC ABB 
             Y2T = (120.0 / (SP2 ^ 1 - 1)) * TIEMPO_MULTIPLICADOR
         End If
@@ -430,56 +430,56 @@ Partial Public Class Form1
         'INICIO MULTILIN
         '------PARA EXTREMADAMENTE INVERSA EN ANSI MULTILIN---------------
         If OPCION_MULTILIN = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR EXTREMADAMENTE INVERSA EN ANSI MULTILIN
             Y2T = (((0.2294 / (SP2 - 0.5)) + (3.0094 / (SP2 - 0.5) ^ 2) + (0.7222 / (SP2 - 0.5) ^ 3) + 0.0399)) * TIEMPO_MULTIPLICADOR
         End If
 
         '-------PARA MUY INVERSA EN ANSI MULTILIN---------------
         If OPCION_MULTILIN = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MUY INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR MUY INVERSA EN ANSI MULTILIN
             Y2T = (((0.7989 / (SP2 - 0.34)) + ((-0.284 / (SP2 - 0.34) ^ 2)) + (4.0505 / (SP2 - 0.34) ^ 3) + 0.0615)) * TIEMPO_MULTIPLICADOR
         End If
 
         '-----------PARA NORMAL INVERSA EN ANSI MULTILIN----------------------
         If OPCION_MULTILIN = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "NORMAL INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR NORMAL INVERSA EN ANSI MULTILIN
             Y2T = ((((2.2614 / (SP2 - 0.3)) + ((-4.1899 / (SP2 - 0.3) ^ 2)) + (9.1272 / (SP2 - 0.3) ^ 3) + 0.0274)) * TIEMPO_MULTIPLICADOR)
         End If
 
         '-----------PARA MODERADAMENTE INVERSA EN ANSI MULTILIN-----------
         If OPCION_MULTILIN = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MODERAD. INVERSA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR MODERADAMENTE INVERSA EN ANSI MULTILIN
             Y2T = (((0.6791 / (SP2 - 0.8)) + ((-0.08 / (SP2 - 0.8) ^ 2)) + (0.1271 / (SP2 - 0.8) ^ 3) + 0.1735)) * TIEMPO_MULTIPLICADOR
         End If
 
         '-------PARA CURVA A IEC MULTILIN---------------------------------
         If OPCION_MULTILIN = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "CURVA A" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR CURVA A IEC MULTILIN 
             Y2T = (0.14 / (SP2 ^ 0.02 - 1)) * TIEMPO_MULTIPLICADOR
         End If
 
         '-------PARA CURVA B IEC MULTILIN---------------------------------
         If OPCION_MULTILIN = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "CURVA B" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR CURVA B IEC MULTILIN 
             Y2T = (13.5 / (SP2 - 1)) * TIEMPO_MULTIPLICADOR
         End If
 
         '-------PARA CURVA C IEC MULTILIN---------------------------------
         If OPCION_MULTILIN = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "CURVA C" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR CURVA C IEC MULTILIN 
             Y2T = (80.0 / (SP2 ^ 2 - 1)) * TIEMPO_MULTIPLICADOR
         End If
 
         '-----PARA CORTO TIEMPO INVERSA IEC MULTILIN---------------------------------
         If OPCION_MULTILIN = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA CORTA" _
-        AndAlso CheckBox1.Checked = True Then
+        AndAlso CheckBox2.Checked = True Then
             'CALCULAR CORTO TIEMPO INVERSA IEC MULTILIN 
             Y2T = (0.05 / (SP2 ^ 0.04 - 1)) * TIEMPO_MULTIPLICADOR
         End If
@@ -497,7 +497,7 @@ Partial Public Class Form1
         ' match the column order of the target list: label, I, measured T, curve T, tolerance,
         ' difference, scaled current, verdict.
         LVI.SubItems.Add(CStr(TP2))
-        ' Y2T is a field, not a local. When CheckBox1 is unchecked or no curve block matches, it
+        ' Y2T is a field, not a local. When CheckBox2 is unchecked or no curve block matches, it
         ' still holds the value from the previous call (0 before any). At SP2 = 1 the (SP2^n - 1)
         ' terms are zero, and Single division gives infinity rather than an exception.
         LVI.SubItems.Add(Y2T)

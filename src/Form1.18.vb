@@ -50,54 +50,54 @@ Partial Public Class Form1
 
         'Funciones de Tiempo Inverso(Siemens)
 
-        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "NORMAL INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "NORMAL INVERSA" AndAlso CheckBox6.Checked = True Then
             'ANSI NORMAL INVERSA
             Y2T = ((8.9341 / (Puntos_Y ^ 2.0938 - 1) + 0.17966) * Y_Ip)
         End If
 
-        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "INVERSA CORTA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "INVERSA CORTA" AndAlso CheckBox6.Checked = True Then
             'ANSI INVERSA CORTA
             Y2T = ((0.2663 / (Puntos_Y ^ 1.2969 - 1) + 0.03393) * Y_Ip)
         End If
 
-        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "INVERSA LARGA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "INVERSA LARGA" AndAlso CheckBox6.Checked = True Then
             'ANSI INVERSA LARGA
             Y2T = ((5.6143 / (Puntos_Y - 1) + 2.18592) * Y_Ip)
         End If
 
         ' The 0.02 exponent makes the denominator tiny near M = 1. At M = 1.1, 1.1^0.02 − 1 ≈
         ' 0.0019, so the time is large.
-        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MODERAD. INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MODERAD. INVERSA" AndAlso CheckBox6.Checked = True Then
             'ANSI MODERADAMENTE INVERSA
             Y2T = ((0.0103 / (Puntos_Y ^ 0.02 - 1) + 0.0228) * Y_Ip)
         End If
-        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox6.Checked = True Then
             'ANSI MUY INVERSA
             Y2T = ((3.922 / (Puntos_Y ^ 2 - 1) + 0.0982) * Y_Ip)
         End If
-        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox6.Checked = True Then
             'ANSI EXTREMADAMENTE INVERSA
             Y2T = ((5.64 / (Puntos_Y ^ 2 - 1) + 0.02434) * Y_Ip)
         End If
-        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "INVERSA DEFINIDA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "INVERSA DEFINIDA" AndAlso CheckBox6.Checked = True Then
             'ANSI INVERSA DEFINIDA
             Y2T = ((0.4797 / (Puntos_Y ^ 1.5625 - 1) + 0.21359) * Y_Ip)
         End If
         ' At M = 10, 10^0.02 ≈ 1.0471 and 0.14 / 0.0471 ≈ 2.97 s per unit of Y_Ip. M = 1 divides
         ' by zero and gives Infinity. M below 1 gives a negative time.
-        If OPCION_SIEMENS = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "NORMAL INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SIEMENS = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "NORMAL INVERSA" AndAlso CheckBox6.Checked = True Then
             'IEC NORMAL INVERSA
             Y2T = ((0.14 / (Puntos_Y ^ 0.02 - 1)) * Y_Ip)
         End If
-        If OPCION_SIEMENS = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA CORTA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SIEMENS = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA CORTA" AndAlso CheckBox6.Checked = True Then
             'IEC INVERSA CORTA
             Y2T = ((13.5 / (Puntos_Y ^ 1 - 1)) * Y_Ip)
         End If
-        If OPCION_SIEMENS = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SIEMENS = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox6.Checked = True Then
             'IEC EXTREMADAMENTE INVERSA
             Y2T = ((80 / (Puntos_Y ^ 2 - 1)) * Y_Ip)
         End If
-        If OPCION_SIEMENS = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA LARGA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SIEMENS = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA LARGA" AndAlso CheckBox6.Checked = True Then
             'IEC INVERSA LARGA
             Y2T = ((120 / (Puntos_Y ^ 1 - 1)) * Y_Ip)
         End If
@@ -106,90 +106,90 @@ Partial Public Class Form1
 
         'Funciones de Tiempo Inverso (Schneider)
 
-        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEEE" And ComboBox2.Text = "INVERSA MODERADA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEEE" And ComboBox2.Text = "INVERSA MODERADA" AndAlso CheckBox6.Checked = True Then
             ' Schneider curves divide Y_Ip by about the base curve's time at M = 10. For MUY
             ' INVERSA, 3.922 / 99 + 0.098 ≈ 0.138, so Y2T is close to Y_Ip at ten times pickup.
             Y2T = ((0.01 / (Puntos_Y ^ 0.02 - 1) + 0.023) * (Y_Ip / 0.241))
         End If
 
-        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEEE" And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEEE" And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((3.922 / (Puntos_Y ^ 2 - 1) + 0.098) * (Y_Ip / 0.138))
         End If
 
-        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEEE" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEEE" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((5.64 / (Puntos_Y ^ 2 - 1) + 0.0243) * (Y_Ip / 0.081))
         End If
 
-        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA/A" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA/A" AndAlso CheckBox6.Checked = True Then
             ' 2.97, 1.5 (13.5 / 9), 13.33 (120 / 9) and 0.808 (80 / 99) are these IEC curves'
             ' times at M = 10. That makes Y2T equal Y_Ip there.
             Y2T = ((0.14 / (Puntos_Y ^ 0.02 - 1)) * (Y_Ip / 2.97))
         End If
-        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "MUY INVERSA/B" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "MUY INVERSA/B" AndAlso CheckBox6.Checked = True Then
             Y2T = ((13.5 / (Puntos_Y - 1)) * (Y_Ip / 1.5))
         End If
-        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA LARGA/B" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA LARGA/B" AndAlso CheckBox6.Checked = True Then
             Y2T = ((120 / (Puntos_Y - 1)) * (Y_Ip / 13.33))
         End If
-        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "EXTREMADAMENTE INVERSA/C" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "EXTREMADAMENTE INVERSA/C" AndAlso CheckBox6.Checked = True Then
             Y2T = ((80 / (Puntos_Y ^ 2 - 1)) * (Y_Ip / 0.808))
         End If
-        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "ULTRA INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "ULTRA INVERSA" AndAlso CheckBox6.Checked = True Then
             ' Unlike the other Schneider curves, there is no divisor here, so Y_Ip scales the raw
             ' curve.
             Y2T = ((315.2 / (Puntos_Y ^ 2.5 - 1)) * Y_Ip)
         End If
-        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IAC" And ComboBox2.Text = "INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IAC" And ComboBox2.Text = "INVERSA" AndAlso CheckBox6.Checked = True Then
             ' IAC form. The pole is at M = 0.8, not 1. At M = 10: 0.863/9.2 − 0.418/84.64 +
             ' 0.195/778.7 + 0.208 ≈ 0.297, which equals the divisor, so Y2T = Y_Ip at ten times
             ' pickup.
             Y2T = ((0.863 / (Puntos_Y - 0.8) + (-0.418) / (Puntos_Y - 0.8) ^ 2 + 0.195 / (Puntos_Y - 0.8) ^ 3 + 0.208) * (Y_Ip / 0.297))
         End If
-        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IAC" And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IAC" And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((0.795 / (Puntos_Y - 0.1) + (-1.288) / (Puntos_Y - 0.1) ^ 2 + 7.958 / (Puntos_Y - 0.1) ^ 3 + 0.09) * (Y_Ip / 0.165))
         End If
-        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IAC" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SCHNEIDER = True And ComboBox1.Text = "IAC" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((0.638 / (Puntos_Y - 0.62) + 1.787 / (Puntos_Y - 0.62) ^ 2 + 0.246 / (Puntos_Y - 0.62) ^ 3 + 0.004) * (Y_Ip / 0.092))
         End If
 
         ''''''''''Caso especial para la SEL USA
         'Funciones de Tiempo Inverso(SEL USA)
 
-        If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U1-MODERAD. INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U1-MODERAD. INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((0.0104 / (Puntos_Y ^ 0.02 - 1) + 0.0226) * Y_Ip)
         End If
 
-        If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U2-INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U2-INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((5.95 / (Puntos_Y ^ 2 - 1) + 0.18) * Y_Ip)
         End If
 
-        If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U3-MUY INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U3-MUY INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((3.88 / (Puntos_Y ^ 2 - 1) + 0.0963) * Y_Ip)
         End If
 
-        If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U4-EXTREM. INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U4-EXTREM. INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((5.67 / (Puntos_Y ^ 2 - 1) + 0.0352) * Y_Ip)
         End If
-        If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U5-CORTO TIEMPO INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SEL = True And ComboBox1.Text = "Curvas US" And ComboBox2.Text = "U5-CORTO TIEMPO INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((0.00342 / (Puntos_Y ^ 0.02 - 1) + 0.00262) * Y_Ip)
         End If
 
-        If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C1-ESTANDARD INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C1-ESTANDARD INVERSA" AndAlso CheckBox6.Checked = True Then
             'IEC NORMAL INVERSA
             Y2T = ((0.14 / (Puntos_Y ^ 0.02 - 1)) * Y_Ip)
         End If
-        If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C2-MUY INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C2-MUY INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((13.5 / (Puntos_Y - 1)) * Y_Ip)
         End If
-        If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C3-EXTREM. INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C3-EXTREM. INVERSA" AndAlso CheckBox6.Checked = True Then
             'IEC EXTREMADAMENTE INVERSA
             Y2T = ((80 / (Puntos_Y ^ 2 - 1)) * Y_Ip)
         End If
-        If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C4-LARGO TIEMPO INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C4-LARGO TIEMPO INVERSA" AndAlso CheckBox6.Checked = True Then
             'IEC INVERSA LARGA
             Y2T = ((120 / (Puntos_Y ^ 1 - 1)) * Y_Ip)
         End If
-        If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C5-CORTO TIEMPO INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_SEL = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "C5-CORTO TIEMPO INVERSA" AndAlso CheckBox6.Checked = True Then
             ' The 0.04 exponent differs from the 0.02 used by the standard inverse curve. At M =
             ' 10: 0.05 / (10^0.04 − 1) ≈ 0.518.
             Y2T = ((0.05 / (Puntos_Y ^ 0.04 - 1)) * Y_Ip)
@@ -198,76 +198,76 @@ Partial Public Class Form1
         ''''''Caso especial para la ABB
         '''Fucniones de Tiempo Inverso (ABB)
 
-        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox6.Checked = True Then
             ' ABB ANSI curves scale by (14·Y_Ip − 5)/9 instead of Y_Ip. For example, Y_Ip = 2
             ' gives 23/9 ≈ 2.56 and Y_Ip = 0.5 gives 0.222. The factor is 0 at Y_Ip = 5/14 ≈ 0.357
             ' and negative below that.
             Y2T = ((6.407 / (Puntos_Y ^ 2 - 1) + 0.025) * ((14 * Y_Ip - 5) / 9))
         End If
-        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = (2.855 / (Puntos_Y ^ 2 - 1) + 0.0712) * ((14 * Y_Ip - 5) / 9)
         End If
-        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((0.0086 / (Puntos_Y ^ 0.02 - 1) + 0.0185) * ((14 * Y_Ip - 5) / 9))
         End If
-        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "CORTO TIEMPO INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "CORTO TIEMPO INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((0.00172 / (Puntos_Y ^ 0.02 - 1) + 0.0037) * ((14 * Y_Ip - 5) / 9))
         End If
-        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "CORTO TIEMPO EXTREM INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "CORTO TIEMPO EXTREM INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((1.281 / (Puntos_Y ^ 2 - 1) + 0.005) * ((14 * Y_Ip - 5) / 9))
         End If
-        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "LARGO TIEMPO MUY INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "LARGO TIEMPO MUY INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((28.55 / (Puntos_Y ^ 2 - 1) + 0.712) * ((14 * Y_Ip - 5) / 9))
         End If
-        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "LARGO TIEMPO EXTREM INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "LARGO TIEMPO EXTREM INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((64.07 / (Puntos_Y ^ 2 - 1) + 0.25) * ((14 * Y_Ip - 5) / 9))
         End If
-        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "LARGO TIEMPO INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_ABB = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "LARGO TIEMPO INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((0.086 / (Puntos_Y ^ 0.02 - 1) + 0.185) * ((14 * Y_Ip - 5) / 9))
         End If
         ' The ABB IEC curves use plain Y_Ip, without the ANSI factor.
-        If OPCION_ABB = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_ABB = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((80 / (Puntos_Y ^ 2 - 1)) * Y_Ip)
         End If
-        If OPCION_ABB = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_ABB = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((13.5 / (Puntos_Y - 1)) * Y_Ip)
         End If
-        If OPCION_ABB = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_ABB = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((0.14 / (Puntos_Y ^ 0.02 - 1)) * Y_Ip)
         End If
-        If OPCION_ABB = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "LARGO TIEMPO INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_ABB = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "LARGO TIEMPO INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((120 / (Puntos_Y ^ 1 - 1)) * Y_Ip)
         End If
 
         ''''Fucniones de Tiempo Inverso (Multilin)
 
-        If OPCION_MULTILIN = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_MULTILIN = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox6.Checked = True Then
             ' Same polynomial form as IAC, shifted by 0.5. It has no divisor, and it is singular
             ' at M = 0.5 rather than 1.
             Y2T = ((0.2294 / (Puntos_Y - 0.5) + 3.0094 / (Puntos_Y - 0.5) ^ 2 + 0.7222 / (Puntos_Y - 0.5) ^ 3 + 0.0399) * Y_Ip)
         End If
-        If OPCION_MULTILIN = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_MULTILIN = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((0.7989 / (Puntos_Y - 0.34) + (-0.284) / (Puntos_Y - 0.34) ^ 2 + 4.0505 / (Puntos_Y - 0.34) ^ 3 + 0.0615) * Y_Ip)
         End If
-        If OPCION_MULTILIN = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "NORMAL INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_MULTILIN = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "NORMAL INVERSA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((2.2614 / (Puntos_Y - 0.3) + (-4.1899) / (Puntos_Y - 0.3) ^ 2 + 9.1272 / (Puntos_Y - 0.3) ^ 3 + 0.0274) * Y_Ip)
         End If
-        If OPCION_MULTILIN = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MODERAD. INVERSA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_MULTILIN = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "MODERAD. INVERSA" AndAlso CheckBox6.Checked = True Then
             'ANSI MODERADAMENTE INVERSA
             Y2T = ((0.6791 / (Puntos_Y - 0.8) + (-0.08) / (Puntos_Y - 0.8) ^ 2 + 0.1271 / (Puntos_Y - 0.8) ^ 3 + 0.1735) * Y_Ip)
         End If
-        If OPCION_MULTILIN = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "CURVA A" AndAlso CheckBox1.Checked = True Then
+        If OPCION_MULTILIN = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "CURVA A" AndAlso CheckBox6.Checked = True Then
             'IEC NORMAL INVERSA
             Y2T = ((0.14 / (Puntos_Y ^ 0.02 - 1)) * Y_Ip)
         End If
-        If OPCION_MULTILIN = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "CURVA B" AndAlso CheckBox1.Checked = True Then
+        If OPCION_MULTILIN = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "CURVA B" AndAlso CheckBox6.Checked = True Then
             Y2T = ((13.5 / (Puntos_Y - 1)) * Y_Ip)
         End If
-        If OPCION_MULTILIN = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "CURVA C" AndAlso CheckBox1.Checked = True Then
+        If OPCION_MULTILIN = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "CURVA C" AndAlso CheckBox6.Checked = True Then
             'IEC EXTREMADAMENTE INVERSA
             Y2T = ((80 / (Puntos_Y ^ 2 - 1)) * Y_Ip)
         End If
-        If OPCION_MULTILIN = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA CORTA" AndAlso CheckBox1.Checked = True Then
+        If OPCION_MULTILIN = True And ComboBox1.Text = "IEC" And ComboBox2.Text = "INVERSA CORTA" AndAlso CheckBox6.Checked = True Then
             Y2T = ((0.05 / (Puntos_Y ^ 0.04 - 1)) * Y_Ip)
         End If
 
@@ -304,13 +304,13 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub ToolStripButton13_Click(sender As Object, e As EventArgs) Handles ToolStripButton13.Click
         Me.Close()
-        Form10_Bienvenida.Close()
+        Form11_IniDemo.Close()
 
     End Sub
 
     Private Sub SalirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalirToolStripMenuItem.Click
         Me.Close()
-        Form10_Bienvenida.Close()
+        Form11_IniDemo.Close()
 
     End Sub
 

@@ -211,6 +211,11 @@ Partial Public Class Form1
 
 
     Private Sub PrintToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintToolStripMenuItem.Click
+        PrintDialog1.Document = PrintDocument1
+        If PrintDialog1.ShowDialog = DialogResult.OK Then
+            PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+            PrintDocument1.Print()
+        End If
     End Sub
 
     Private Sub FondoBlancoToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles FondoBlancoToolStripMenuItem.Click

@@ -232,7 +232,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripButton14_Click(sender As Object, e As EventArgs) Handles ToolStripButton14.Click
+    Private Sub ToolStripButton14_Click(sender As Object, e As EventArgs) Handles ToolStripButton14.Click, SalvarToolStripMenuItem.Click
         ' A cancelled dialog leaves the method before any bitmap is created.
         If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim nombre As String

@@ -1,0 +1,19 @@
+Public Class RegistrationTests
+
+    <Fact>
+    Sub WrongAndEmptyKeysAreRefusedWithAWarning()
+        Settings.Producto_Registrado = False
+        Dim key = Forms.Form12_ClaveRegistro
+        key.Show()
+
+        For Each typed In {"WRONG-KEY-0000", ""}
+            key.TextBox1.Text = typed
+            Assert.Equal(1, Warnings(Sub() key.Button1.PerformClick()))
+            Assert.False(Settings.Producto_Registrado)
+            Assert.True(key.Visible)
+            Assert.False(Forms.Form13_AceptarClave.Visible)
+        Next
+        key.Close()
+    End Sub
+
+End Class
