@@ -740,7 +740,7 @@ Partial Class Form8_PUNTOS
         'Form8_PUNTOS
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1000, 622)
         Me.Controls.Add(Me.Label50)

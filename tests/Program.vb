@@ -38,4 +38,72 @@ Module Program
         Return closed
     End Function
 
+    ''' <summary>
+    ''' A new main window, opened from a new trial screen by its ENTRAR button, as the
+    ''' program starts it.
+    ''' </summary>
+    Function NewMain() As Form1
+        Forms.Form1 = Nothing
+        Forms.Form11_IniDemo = Nothing
+        Forms.Form11_IniDemo.Show()
+        Forms.Form11_IniDemo.Button1.PerformClick()
+        Return Forms.Form1
+    End Function
+
+    ''' <summary>
+    ''' Picks the manufacturer, standard and curve and types the settings, as a user does.
+    ''' </summary>
+    Sub SetCurve(f As Form1, maker As RadioButton, norma As String, curva As String, ip As String, td As String, Optional pickup As String = "", Optional tInst As String = "", Optional relay As String = "1")
+        maker.Checked = True
+        f.ComboBox1.SelectedItem = norma
+        f.ComboBox2.SelectedItem = curva
+        f.TextBox21.Text = relay
+        f.TextBox1.Text = ip
+        f.TextBox2.Text = td
+        f.TextBox3.Text = pickup
+        f.TextBox4.Text = tInst
+    End Sub
+
+    ''' <summary>
+    ''' The IEC normal inverse time at a multiple m of Ip.
+    ''' </summary>
+    Function IecNormal(m As Double, td As Double) As Double
+        Return 0.14 / (m ^ 0.02 - 1) * td
+    End Function
+
+    ''' <summary>
+    ''' Prints the document's page onto a bitmap through its own PrintPage handler, with no
+    ''' printer and no dialog.
+    ''' </summary>
+    Function PrintPage(doc As Printing.PrintDocument) As Bitmap
+        Dim page As New Bitmap(850, 1100)
+        doc.PrintController = New BitmapPrintController With {.Page = page}
+        doc.Print()
+        Return page
+    End Function
+
+    Class BitmapPrintController
+        Inherits Printing.PrintController
+        Public Page As Bitmap
+
+        Public Overrides Function OnStartPage(document As Printing.PrintDocument, e As Printing.PrintPageEventArgs) As Graphics
+            Dim g = Graphics.FromImage(Page)
+            g.Clear(Color.White)
+            Return g
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' How many pixels of the rectangle are not white.
+    ''' </summary>
+    Function Inked(page As Bitmap, area As Rectangle) As Integer
+        Dim n = 0
+        For x = area.Left To area.Right - 1
+            For y = area.Top To area.Bottom - 1
+                If page.GetPixel(x, y).ToArgb() <> Color.White.ToArgb() Then n += 1
+            Next
+        Next
+        Return n
+    End Function
+
 End Module

@@ -5,6 +5,7 @@ Public Class TrialTests
         Settings.Producto_Registrado = False
         Settings.Ya_Ingreso = False
         Settings.Save()
+        Forms.Form11_IniDemo = Nothing
         Dim demo = Forms.Form11_IniDemo
         demo.Show()
 
