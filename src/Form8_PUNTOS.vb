@@ -39,6 +39,16 @@ Public Class Form8_PUNTOS
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
+        ' The page is drawn on a bitmap at three times the size and then copied onto the printer
+        ' page: on Mono's printer Graphics, text drawn directly comes out misplaced and too large,
+        ' and text drawn in a rectangle not at all. At 100 dpi a font's points convert to the
+        ' same hundredths of an inch as on the printer.
+        Dim Pagina As New Bitmap(e.PageBounds.Width * 3, e.PageBounds.Height * 3)
+        Pagina.SetResolution(100, 100)
+        Dim g As Graphics = Graphics.FromImage(Pagina)
+        g.Clear(Color.White)
+        g.ScaleTransform(3, 3)
+
         Dim pn As New Pen(Color.Black, 1)
         Dim pn2 As New Pen(Color.Gray, 1)
         Dim Negrita As New Font("arial", 9, FontStyle.Bold)
@@ -50,23 +60,23 @@ Public Class Form8_PUNTOS
         Dim y As Integer
 
         '------------------------------ Logo------------------------------------------------------
-        e.Graphics.DrawImage(My.Resources.Resources.Logo, 20, 20, 50, 50)
-        e.Graphics.DrawString("Relay Tripping Curves-PRO  ", New Font("Comic Sans MS", 12, FontStyle.Bold), Brushes.Black, 70, 30)
+        g.DrawImage(My.Resources.Resources.Logo, 20, 20, 50, 50)
+        g.DrawString("Relay Tripping Curves-PRO  ", New Font("Comic Sans MS", 12, FontStyle.Bold), Brushes.Black, 70, 30)
         '------------------------------ Fecha y Hora --------------------------------------------
-        e.Graphics.DrawString(Label26.Text, New Font("arial", 10, FontStyle.Bold), Brushes.Black, 500, 50)
-        e.Graphics.DrawString(F, New Font("arial", 10), Brushes.Black, 550, 50)
-        e.Graphics.DrawString(Label27.Text, New Font("arial", 10, FontStyle.Bold), Brushes.Black, 650, 50)
-        e.Graphics.DrawString(Hora, New Font("arial", 10), Brushes.Black, 690, 50)
-        e.Graphics.DrawLine(pn, 0, 80, 1000, 80)
+        g.DrawString(Label26.Text, New Font("arial", 10, FontStyle.Bold), Brushes.Black, 500, 50)
+        g.DrawString(F, New Font("arial", 10), Brushes.Black, 550, 50)
+        g.DrawString(Label27.Text, New Font("arial", 10, FontStyle.Bold), Brushes.Black, 650, 50)
+        g.DrawString(Hora, New Font("arial", 10), Brushes.Black, 690, 50)
+        g.DrawLine(pn, 0, 80, 1000, 80)
 
         '------------------------------ Título y fecha de la prueba ------------------------------
         Dim Grande As New Font("arial", 14, FontStyle.Bold)
-        e.Graphics.DrawString(Label20.Text, Grande, Brushes.Navy, (e.PageBounds.Width - e.Graphics.MeasureString(Label20.Text, Grande).Width) / 2, 90)
+        g.DrawString(Label20.Text, Grande, Brushes.Navy, (e.PageBounds.Width - g.MeasureString(Label20.Text, Grande).Width) / 2, 90)
         ' Label25 and Label24 carry leading spaces in English to align them on screen.
-        e.Graphics.DrawString(Label25.Text.Trim, Negrita, Brushes.Black, 20, 125)
-        e.Graphics.DrawString(DateTimePicker1.Value.ToShortDateString, Negrita, Brushes.DarkBlue, 160, 125)
-        e.Graphics.DrawString(Label24.Text.Trim, Negrita, Brushes.Black, 300, 125)
-        e.Graphics.DrawString(DateTimePicker2.Value.ToShortTimeString, Negrita, Brushes.DarkBlue, 440, 125)
+        g.DrawString(Label25.Text.Trim, Negrita, Brushes.Black, 20, 125)
+        g.DrawString(DateTimePicker1.Value.ToShortDateString, Negrita, Brushes.DarkBlue, 160, 125)
+        g.DrawString(Label24.Text.Trim, Negrita, Brushes.Black, 300, 125)
+        g.DrawString(DateTimePicker2.Value.ToShortTimeString, Negrita, Brushes.DarkBlue, 440, 125)
 
         '------------------------------ Datos de los tres grupos ----------------------------------
         ' Side by side, each label followed by what was typed beside it; a long entry is cut at
@@ -78,67 +88,71 @@ Public Class Form8_PUNTOS
         Dim Campos As TextBox()() = {New TextBox() {TextBox1, TextBox2, TextBox3, TextBox4},
                                      New TextBox() {TextBox5, TextBox6, TextBox7, TextBox8, TextBox9},
                                      New TextBox() {TextBox10, TextBox11, TextBox12}}
-        For g As Integer = 0 To 2
-            x = 20 + g * 270
-            e.Graphics.DrawString(Encabezados(g).Text, Negrita, Brushes.Maroon, x, 155)
-            For i As Integer = 0 To Etiquetas(g).Length - 1
+        For n As Integer = 0 To 2
+            x = 20 + n * 270
+            g.DrawString(Encabezados(n).Text, Negrita, Brushes.Maroon, x, 155)
+            For i As Integer = 0 To Etiquetas(n).Length - 1
                 y = 177 + i * 18
-                e.Graphics.DrawString(Etiquetas(g)(i).Text, New Font("arial", 8, FontStyle.Bold), Brushes.Black, x, y)
-                e.Graphics.DrawString(Campos(g)(i).Text, Normal, Brushes.DarkBlue, New RectangleF(x + 105, y, 155, 15))
+                g.DrawString(Etiquetas(n)(i).Text, New Font("arial", 8, FontStyle.Bold), Brushes.Black, x, y)
+                g.DrawString(Campos(n)(i).Text, Normal, Brushes.DarkBlue, New RectangleF(x + 105, y, 155, 15))
             Next
         Next
-        e.Graphics.DrawLine(pn, 0, 270, 1000, 270)
+        g.DrawLine(pn, 0, 270, 1000, 270)
 
         '------------------------------ Datos del ajuste -----------------------------------------
-        e.Graphics.DrawString(Label28.Text, Seccion, Brushes.Maroon, 20, 280)
-        e.Graphics.DrawString(Form1.Label40.Text, Negrita, Brushes.Black, 20, 305)
-        e.Graphics.DrawString(Form1.TextBox19.Text, Negrita, Brushes.DarkBlue, 120, 305)
-        e.Graphics.DrawString(Form1.Label6.Text, Negrita, Brushes.Black, 20, 325)
-        e.Graphics.DrawString(Form1.ComboBox1.Text, Negrita, Brushes.DarkBlue, 120, 325)
-        e.Graphics.DrawString(Form1.Label7.Text, Negrita, Brushes.Black, 20, 345)
-        e.Graphics.DrawString(Form1.ComboBox2.Text, New Font("arial", 8, FontStyle.Bold), Brushes.DarkBlue, 120, 345)
-        e.Graphics.DrawString("Ip:", Negrita, Brushes.Black, 20, 370)
-        e.Graphics.DrawString(Form1.TextBox1.Text & " Amp", Negrita, Brushes.DarkBlue, 120, 370)
-        e.Graphics.DrawString("TD:", Negrita, Brushes.Black, 20, 390)
-        e.Graphics.DrawString(Form1.TextBox2.Text & " " & Form1.Label9.Text, Negrita, Brushes.DarkBlue, 120, 390)
-        e.Graphics.DrawString("I>:", Negrita, Brushes.Black, 20, 415)
-        e.Graphics.DrawString(Form1.TextBox3.Text & " Amp", Negrita, Brushes.DarkBlue, 120, 415)
-        e.Graphics.DrawString("TI>:", Negrita, Brushes.Black, 20, 435)
-        e.Graphics.DrawString(Form1.TextBox4.Text & " " & Form1.Label9.Text, Negrita, Brushes.DarkBlue, 120, 435)
-        e.Graphics.DrawString(Form1.Label14.Text & ":", Negrita, Brushes.Black, 20, 460)
-        e.Graphics.DrawString(Form1.TextBox7.Text & " / " & Form1.TextBox8.Text, Negrita, Brushes.DarkBlue, 120, 460)
+        g.DrawString(Label28.Text, Seccion, Brushes.Maroon, 20, 280)
+        g.DrawString(Form1.Label40.Text, Negrita, Brushes.Black, 20, 305)
+        g.DrawString(Form1.TextBox19.Text, Negrita, Brushes.DarkBlue, 120, 305)
+        g.DrawString(Form1.Label6.Text, Negrita, Brushes.Black, 20, 325)
+        g.DrawString(Form1.ComboBox1.Text, Negrita, Brushes.DarkBlue, 120, 325)
+        g.DrawString(Form1.Label7.Text, Negrita, Brushes.Black, 20, 345)
+        g.DrawString(Form1.ComboBox2.Text, New Font("arial", 8, FontStyle.Bold), Brushes.DarkBlue, 120, 345)
+        g.DrawString("Ip:", Negrita, Brushes.Black, 20, 370)
+        g.DrawString(Form1.TextBox1.Text & " Amp", Negrita, Brushes.DarkBlue, 120, 370)
+        g.DrawString("TD:", Negrita, Brushes.Black, 20, 390)
+        g.DrawString(Form1.TextBox2.Text & " " & Form1.Label9.Text, Negrita, Brushes.DarkBlue, 120, 390)
+        g.DrawString("I>:", Negrita, Brushes.Black, 20, 415)
+        g.DrawString(Form1.TextBox3.Text & " Amp", Negrita, Brushes.DarkBlue, 120, 415)
+        g.DrawString("TI>:", Negrita, Brushes.Black, 20, 435)
+        g.DrawString(Form1.TextBox4.Text & " " & Form1.Label9.Text, Negrita, Brushes.DarkBlue, 120, 435)
+        g.DrawString(Form1.Label14.Text & ":", Negrita, Brushes.Black, 20, 460)
+        g.DrawString(Form1.TextBox7.Text & " / " & Form1.TextBox8.Text, Negrita, Brushes.DarkBlue, 120, 460)
 
         ' ------------------------------ Dibujar la curva------------------------------------------
-        Form1.Chart1.Printing.PrintPaint(e.Graphics, New Rectangle(310, 280, 500, 330))
+        Form1.Chart1.Printing.PrintPaint(g, New Rectangle(310, 280, 500, 330))
 
         '------------------------------ Tabla de resultados --------------------------------------
-        e.Graphics.DrawString(Label38.Text, Seccion, Brushes.Maroon, 20, 625)
+        g.DrawString(Label38.Text, Seccion, Brushes.Maroon, 20, 625)
         Dim Columnas As Integer() = {20, 90, 170, 265, 390, 450, 550, 650}
         Dim Titulos As Label() = {Label30, Label31, Label32, Label33, Label34, Label35, Label36, Label37}
         For c As Integer = 0 To 7
-            e.Graphics.DrawString(Titulos(c).Text, New Font("arial", 8, FontStyle.Bold), Brushes.Black, Columnas(c), 650)
+            g.DrawString(Titulos(c).Text, New Font("arial", 8, FontStyle.Bold), Brushes.Black, Columnas(c), 650)
         Next
-        e.Graphics.DrawLine(pn, 20, 666, 730, 666)
+        g.DrawLine(pn, 20, 666, 730, 666)
 
         ' Every row goes on this one page; Form1 adds at most one row per test point.
         y = 670
         For Each item As ListViewItem In ListView1.Items
             For c As Integer = 0 To Math.Min(7, item.SubItems.Count - 1)
-                e.Graphics.DrawString(item.SubItems(c).Text, Normal, Brushes.DarkBlue, Columnas(c), y)
+                g.DrawString(item.SubItems(c).Text, Normal, Brushes.DarkBlue, Columnas(c), y)
             Next
-            e.Graphics.DrawLine(pn2, 20, y + 16, 730, y + 16)
+            g.DrawLine(pn2, 20, y + 16, 730, y + 16)
             y = y + 18
         Next
 
         '------------------------------ Notas ----------------------------------------------------
         y = y + 15
-        e.Graphics.DrawString(Label1.Text, Seccion, Brushes.Maroon, 20, y)
-        e.Graphics.DrawString(TextBox13.Text, New Font("arial", 9), Brushes.Black, New RectangleF(20, y + 20, 790, 1025 - y - 20))
+        g.DrawString(Label1.Text, Seccion, Brushes.Maroon, 20, y)
+        g.DrawString(TextBox13.Text, New Font("arial", 9), Brushes.Black, New RectangleF(20, y + 20, 790, 1025 - y - 20))
 
         '------------------------------ Pie de página --------------------------------------------
-        e.Graphics.DrawLine(pn2, 20, 1035, 810, 1035)
-        e.Graphics.DrawImage(PictureBox8.Image, 600, 1040, 60, 25)
-        e.Graphics.DrawString(Label50.Text, New Font("arial", 7, FontStyle.Bold), Brushes.Black, 660, 1045)
+        g.DrawLine(pn2, 20, 1035, 810, 1035)
+        g.DrawImage(PictureBox8.Image, 600, 1040, 60, 25)
+        g.DrawString(Label50.Text, New Font("arial", 7, FontStyle.Bold), Brushes.Black, 660, 1045)
+
+        e.Graphics.DrawImage(Pagina, New Rectangle(0, 0, e.PageBounds.Width, e.PageBounds.Height))
+        g.Dispose()
+        Pagina.Dispose()
 
     End Sub
 

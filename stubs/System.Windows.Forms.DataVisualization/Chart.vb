@@ -548,6 +548,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
         Protected Overrides Sub OnMouseLeave(e As EventArgs)
             MyBase.OnMouseLeave(e)
+            If _toolTipText = "" Then Return
             _toolTipText = ""
             _toolTip.Hide(Me)
         End Sub
