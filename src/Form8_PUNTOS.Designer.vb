@@ -222,7 +222,7 @@ Partial Class Form8_PUNTOS
         '
         'Label2
         '
-        Me.Label2.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.ForeColor = System.Drawing.Color.Maroon
         Me.Label2.Location = New System.Drawing.Point(5, 3)
         Me.Label2.Name = "Label2"
@@ -324,7 +324,7 @@ Partial Class Form8_PUNTOS
         '
         'Label13
         '
-        Me.Label13.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label13.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label13.ForeColor = System.Drawing.Color.Maroon
         Me.Label13.Location = New System.Drawing.Point(5, 3)
         Me.Label13.Name = "Label13"
@@ -440,7 +440,7 @@ Partial Class Form8_PUNTOS
         '
         'Label22
         '
-        Me.Label22.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label22.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label22.ForeColor = System.Drawing.Color.Maroon
         Me.Label22.Location = New System.Drawing.Point(5, 3)
         Me.Label22.Name = "Label22"
@@ -716,7 +716,7 @@ Partial Class Form8_PUNTOS
         'PictureBox8
         '
         Me.PictureBox8.Image = My.Resources.Resources.LogoX32
-        Me.PictureBox8.Location = New System.Drawing.Point(700, 592)
+        Me.PictureBox8.Location = New System.Drawing.Point(795, 592)
         Me.PictureBox8.Name = "PictureBox8"
         Me.PictureBox8.Size = New System.Drawing.Size(60, 25)
         Me.PictureBox8.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
@@ -727,11 +727,11 @@ Partial Class Form8_PUNTOS
         '
         Me.Label50.AutoSize = True
         Me.Label50.Font = New System.Drawing.Font("Arial", 7.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label50.Location = New System.Drawing.Point(762, 598)
+        Me.Label50.Location = New System.Drawing.Point(860, 598)
         Me.Label50.Name = "Label50"
-        Me.Label50.Size = New System.Drawing.Size(166, 13)
+        Me.Label50.Size = New System.Drawing.Size(128, 13)
         Me.Label50.TabIndex = 26
-        Me.Label50.Text = "Curvas de disparo de relés de sobrecorriente"
+        Me.Label50.Text = "Curvas de disparo de relés"
         '
         'PrintDialog1
         '

@@ -119,7 +119,7 @@ Public Class Form8_PUNTOS
         g.DrawString(Form1.TextBox7.Text & " / " & Form1.TextBox8.Text, Negrita, Brushes.DarkBlue, 120, 460)
 
         ' ------------------------------ Dibujar la curva------------------------------------------
-        Form1.Chart1.Printing.PrintPaint(g, New Rectangle(310, 280, 500, 330))
+        Form1.Chart1.Printing.PrintPaint(g, New Rectangle(300, 280, 500, 330))
 
         '------------------------------ Tabla de resultados --------------------------------------
         g.DrawString(Label38.Text, Seccion, Brushes.Maroon, 20, 625)
