@@ -77,21 +77,13 @@ Module Program
     ''' </summary>
     Function PrintPage(doc As Printing.PrintDocument) As Bitmap
         Dim page As New Bitmap(850, 1100)
-        doc.PrintController = New BitmapPrintController With {.Page = page}
-        doc.Print()
+        Using g = Graphics.FromImage(page)
+            g.Clear(Color.White)
+            Dim e As New Printing.PrintPageEventArgs(g, New Rectangle(100, 100, 650, 900), New Rectangle(0, 0, 850, 1100), Nothing)
+            GetType(Printing.PrintDocument).GetMethod("OnPrintPage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(doc, {e})
+        End Using
         Return page
     End Function
-
-    Class BitmapPrintController
-        Inherits Printing.PrintController
-        Public Page As Bitmap
-
-        Public Overrides Function OnStartPage(document As Printing.PrintDocument, e As Printing.PrintPageEventArgs) As Graphics
-            Dim g = Graphics.FromImage(Page)
-            g.Clear(Color.White)
-            Return g
-        End Function
-    End Class
 
     ''' <summary>
     ''' How many pixels of the rectangle are not white.
