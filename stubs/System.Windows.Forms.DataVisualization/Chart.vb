@@ -619,7 +619,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                         End If
                     End Using
                     g.Restore(plotState)
-                    DrawLegend(g, area, plot)
+                    DrawLegend(g, plot)
                 End If
             Finally
                 g.Restore(state)
@@ -698,7 +698,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         ' A box at the top right inside the plot: the legend title, then each named series that has points.
-        Private Sub DrawLegend(g As Graphics, area As ChartArea, plot As Rectangle)
+        Private Sub DrawLegend(g As Graphics, plot As Rectangle)
             If Legends.Count = 0 Then Return
             Dim legend = Legends(0)
             Dim items As New List(Of Integer)
