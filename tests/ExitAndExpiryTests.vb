@@ -11,6 +11,7 @@ Public Class ExitAndExpiryTests
 
     <Fact>
     Sub ExpiredTrialClosesTheMainWindowAndAsksForTheKey()
+        Settings.Producto_Registrado = False
         Dim f = NewMain()
         Dim demo = Forms.Form11_IniDemo
         Try

@@ -40,9 +40,10 @@ Module Program
 
     ''' <summary>
     ''' A new main window, opened from a new trial screen by its ENTRAR button, as the
-    ''' program starts it.
+    ''' program starts it, with the trial running whatever an earlier run saved.
     ''' </summary>
     Function NewMain() As Form1
+        Settings.Dias_de_Prueba = Date.Now.AddDays(30)
         Forms.Form1 = Nothing
         Forms.Form11_IniDemo = Nothing
         Forms.Form11_IniDemo.Show()

@@ -2,7 +2,11 @@ Public Class RegistrationTests
 
     <Fact>
     Sub WrongAndEmptyKeysAreRefusedWithAWarning()
+        ' Saved and read back, as on a second start: Mono's settings file then holds every
+        ' setting that was at its default, the keys among them, as an empty value.
         Settings.Producto_Registrado = False
+        Settings.Save()
+        Settings.Reload()
         Dim key = Forms.Form12_ClaveRegistro
         key.Show()
 
