@@ -20,6 +20,9 @@ Partial Public Class Form1
         ValoresSecundariosToolStripMenuItem1.CheckOnClick = True
         ToolTip1.Active = True
         ToolTip2.Active = False
+        ' Mono's ToolStripTextBox forwards no Click from its TextBox: a click in the plot-name box
+        ' reaches ToolStripTextBox1_Click through the box's MouseUp.
+        AddHandler ToolStripTextBox1.TextBox.MouseUp, Sub() ToolStripTextBox1.PerformClick()
 
         Form3_ESCALA.ToolTip1.Active = True
         Form3_ESCALA.ToolTip2.Active = False

@@ -102,7 +102,7 @@ Public Class PlotTests
         Assert.Equal(Color.Black, f.Chart1.ChartAreas(0).BackColor)
 
         f.ToolStripTextBox1.Text = "Feeder 7"
-        f.ToolStripTextBox1.PerformClick()
+        GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ToolStripTextBox1.TextBox, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
         Assert.Equal("Feeder 7", f.Chart1.Titles(0).Text)
     End Sub
 
