@@ -233,7 +233,7 @@ Partial Public Class Form1
         Form8_PUNTOS.Label31.Text = "I Falla"
         Form8_PUNTOS.ColumnHeader1.Text = "I Falla"
         Form8_PUNTOS.Label32.Text = "T Disp (Seg)"
-        Form8_PUNTOS.ColumnHeader3.Text = "Trip T (Seg)"
+        Form8_PUNTOS.ColumnHeader3.Text = "T Disp (Seg)"
         Form8_PUNTOS.Label33.Text = "T Teórico (Seg)"
         Form8_PUNTOS.ColumnHeader4.Text = "T Teórico (Seg)"
         Form8_PUNTOS.Label34.Text = "Tol %"

@@ -22,7 +22,7 @@ Partial Public Class Form1
         Dim PTO_t As Single = Val(TextBox6.Text)
 
         ' This guard also protects the percentage at DIFF_PTO1, which divides by PTO_t.
-        If PTO_I = 0 Or PTO_t = 0 Then
+        If PTO_I = 0 Or PTO_t = 0 Or Val(TextBox1.Text) = 0 Then
             ' Label30 carries the language code, and "EN" selects the English message.
             If Label30.Text = "EN" Then
                 MessageBox.Show("You can select value of I and T and plot the Point .. ", " IMPORTANT ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -34,10 +34,10 @@ Partial Public Class Form1
         End If
 
 
-        ' TextBox5 and TextBox1 are divided as strings that are converted implicitly, so they
-        ' follow the current culture's decimal separator, not Val's. MUL_TIME is the test current
-        ' as a multiple of TextBox1, e.g. 5 / 2 = 2.5.
-        Dim MUL_TIME As Single = TextBox5.Text / TextBox1.Text
+        ' TextBox5 and TextBox1 are read with Val, like the values above. MUL_TIME is the test
+        ' current as a multiple of TextBox1, e.g. 5 / 2 = 2.5.
+        Dim MUL_TIME As Single = Val(TextBox5.Text) / Val(TextBox1.Text)
+        Y2T = 0
 
 
         '------------------------------SIEMENS----------------------------------

@@ -38,7 +38,7 @@ Partial Public Class Form1
         ' Val returns 0 for empty or non-numeric text, so a blank field stops here too. This guard
         ' is also what prevents the division by TP2 further down. Negative values are not
         ' rejected.
-        If IP2 = 0 Or TP2 = 0 Then
+        If IP2 = 0 Or TP2 = 0 Or Val(TextBox1.Text) = 0 Then
 
             ' Only the text "EN" (any case) gives the English message; every other value falls
             ' through to the Spanish one.
@@ -54,12 +54,12 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        ' The pickup multiple used by every curve. VB converts both Text strings to Double with
-        ' the current culture, unlike Val, which always reads "." as the decimal point. Empty or
-        ' non-numeric TextBox1 text throws here. Example: IP2 = 10 and TextBox1 = 2 give SP2 = 5.
+        ' The pickup multiple used by every curve, read with Val like IP2, so "." is always the
+        ' decimal point. Example: IP2 = 10 and TextBox1 = 2 give SP2 = 5.
         ' IEC normal inverse with multiplier 0.1 then gives 0.14 / (5^0.02 - 1) * 0.1 = 0.14 /
         ' 0.0327 * 0.1, about 0.428 s.
-        Dim SP2 As Single = TextBox11.Text / TextBox1.Text
+        Dim SP2 As Single = Val(TextBox11.Text) / Val(TextBox1.Text)
+        Y2T = 0
 
         'REALIZAR CALCULOS PARA SIEMENS
         If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "NORMAL INVERSA" _
@@ -498,7 +498,7 @@ Partial Public Class Form1
         ' difference, scaled current, verdict.
         LVI.SubItems.Add(CStr(TP2))
         ' Y2T is a field, not a local. When CheckBox2 is unchecked or no curve block matches, it
-        ' still holds the value from the previous call (0 before any). At SP2 = 1 the (SP2^n - 1)
+        ' stays at the 0 set above. At SP2 = 1 the (SP2^n - 1)
         ' terms are zero, and Single division gives infinity rather than an exception.
         LVI.SubItems.Add(Y2T)
         ' The Single and Integer arguments here become strings through implicit conversion, using

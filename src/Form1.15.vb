@@ -24,7 +24,7 @@ Partial Public Class Form1
         Yt3 = CSng(Val(TextBox14.Text))
         ' Val turns blank or non-numeric text into 0, so those inputs also stop here. Checking Yt3
         ' here also means the division by Yt3 further down never divides by zero.
-        If Ipunto = 0 Or Yt3 = 0 Then
+        If Ipunto = 0 Or Yt3 = 0 Or Val(TextBox1.Text) = 0 Then
             ' Option Compare Text makes this comparison and all the combo box checks below
             ' case-insensitive.
             If Label30.Text = "EN" Then
@@ -35,14 +35,12 @@ Partial Public Class Form1
             Exit Sub
         End If
         Dim M As Single
-        ' This uses implicit string conversion rather than Val. Text that is not numeric raises a
-        ' conversion error here. Val only accepts a dot as the decimal mark, while this conversion
-        ' follows the current culture, so text such as "1,5" can give a different value than
-        ' Ipunto. For a positive time, M must be above 1 on the power-law curves. At exactly 1
-        ' their denominator is zero.
-        M = TextBox13.Text / TextBox1.Text
+        ' Read with Val, like Ipunto. For a positive time, M must be above 1 on the power-law
+        ' curves. At exactly 1 their denominator is zero.
+        M = Val(TextBox13.Text) / Val(TextBox1.Text)
+        Y2T = 0
         ' Each curve test is a separate If, not ElseIf, so only the combination matching all three
-        ' selections sets Y2T. If CheckBox3 is cleared, no branch runs and Y2T is not recomputed.
+        ' selections sets Y2T. If CheckBox3 is cleared, no branch runs and Y2T stays 0.
         ' Example for the Siemens IEC normal curve with M = 2 and TMS = 0.1: 2^0.02 = 1.01396, so
         ' 0.14 / 0.01396 = 10.03, giving 1.003 s.
         If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "NORMAL INVERSA" AndAlso CheckBox3.Checked = True Then

@@ -37,7 +37,7 @@ Partial Public Class Form1
 
         ' Val returns 0 for blank or non-numeric text, so this also catches empty fields. T4 must
         ' be nonzero because it is the divisor of DIFF_PTO4.
-        If I4 = 0 Or T4 = 0 Then
+        If I4 = 0 Or T4 = 0 Or Val(TextBox1.Text) = 0 Then
             ' Label30 holding "EN" selects the English message; any other value shows the Spanish
             ' one.
             If Label30.Text = "EN" Then
@@ -51,10 +51,9 @@ Partial Public Class Form1
 
         End If
 
-        ' Multiple of pickup, M = test current / TextBox1, e.g. 5 / 1 = 5. Unlike Val above, CDbl
-        ' follows the current culture and throws on empty or non-numeric text. A TextBox1 of 0
-        ' gives Infinity.
-        Dim FALLA_MULTILIN As Single = (CDbl(TextBox15.Text) / CDbl(TextBox1.Text))
+        ' Multiple of pickup, M = test current / TextBox1, e.g. 5 / 1 = 5, read with Val as above.
+        Dim FALLA_MULTILIN As Single = (Val(TextBox15.Text) / Val(TextBox1.Text))
+        Y2T = 0
         '-----------------------------   FINAL  ---------------------------------
         ' ----------- CALCULOS MATEMATICOS  PARA PUNTO MULTIPLO   
         If OPCION_SIEMENS And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "NORMAL INVERSA" AndAlso CheckBox4.Checked Then

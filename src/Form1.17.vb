@@ -22,7 +22,7 @@ Partial Public Class Form1
         Dim T5 As Single = Val(TextBox18.Text)
         ' Both values must be non-zero before anything is computed. T5 is the divisor of the
         ' percentage error further down.
-        If I5 = 0 Or T5 = 0 Then
+        If I5 = 0 Or T5 = 0 Or Val(TextBox1.Text) = 0 Then
             ' Any text other than "EN" falls through to the Spanish message. Option Compare Text
             ' makes this test case-insensitive.
             If Label30.Text = "EN" Then
@@ -35,13 +35,13 @@ Partial Public Class Form1
 
 
         ' M5 is the test current as a multiple of TextBox1. For example, 10 / 2 gives M5 = 5.
-        ' Unlike the Val calls above, this divides the two texts directly, so VB converts each
-        ' string to a number itself.
-        Dim M5 As Single = TextBox17.Text / TextBox1.Text
+        ' Both are read with Val, like the values above.
+        Dim M5 As Single = Val(TextBox17.Text) / Val(TextBox1.Text)
+        Y2T = 0
 
         ' Every block below is a separate If, not an ElseIf. If more than one OPCION_ flag is
         ' true, the last block that matches sets Y2T. If no block matches, or CheckBox5 is
-        ' unchecked, Y2T keeps the value from the previous run (0 on the first run). Option
+        ' unchecked, Y2T stays at the 0 set above. Option
         ' Compare Text makes the combo-box text tests case-insensitive.
         If OPCION_SIEMENS = True And ComboBox1.Text = "ANSI" And ComboBox2.Text = "NORMAL INVERSA" AndAlso CheckBox5.Checked = True Then
             ' The power-law curves have the form (A / (M5^p - 1) + B) times a time dial. M5 must

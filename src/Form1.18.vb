@@ -27,7 +27,7 @@ Partial Public Class Form1
 
         ' Val turns empty or non-numeric text into 0, so this guard also catches blank fields.
         ' Both values must be non-zero because T1 is the divisor of the deviation below.
-        If PR_VALOR_I1 = 0 Or PR_VALOR_T1 = 0 Then
+        If PR_VALOR_I1 = 0 Or PR_VALOR_T1 = 0 Or Val(TextBox1.Text) = 0 Then
 
             ' Label30 holds the UI language. Option Compare Text makes "EN" match in any case, and
             ' the same applies to every ComboBox text test below.
@@ -40,11 +40,11 @@ Partial Public Class Form1
 
         End If
 
-        ' Multiple of pickup M = I / TextBox1, for example 5 / 1 = 5. This string division does
-        ' not go through Val, so an empty or non-numeric TextBox1 raises a conversion exception,
-        ' and 0 gives Infinity. The curve tests that follow are independent Ifs, not ElseIf. If
-        ' more than one OPCION flag is set, the last matching branch wins.
-        Dim Puntos_Y As Single = CSng(TextBox20.Text / TextBox1.Text)
+        ' Multiple of pickup M = I / TextBox1, for example 5 / 1 = 5, both read with Val. The
+        ' curve tests that follow are independent Ifs, not ElseIf. If more than one OPCION flag
+        ' is set, the last matching branch wins.
+        Dim Puntos_Y As Single = CSng(Val(TextBox20.Text) / Val(TextBox1.Text))
+        Y2T = 0
 
         ''caso especial para la siemens''''
 

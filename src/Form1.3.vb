@@ -221,9 +221,9 @@ Partial Public Class Form1
         ' curve.
         If Ix2V2 = 0 Then Ix2V2 = Ix1V1
         Dim STEP_X2 As Single
-        ' 1000 applies only when both thresholds are zero, so the final run from 0 to VlimX stays
-        ' short.
-        If Ix2V2 = 0 Then STEP_X2 = 1000
+        ' 1000 applies when the second threshold, after the fallback above, is zero or negative,
+        ' so the final run from there to VlimX stays short.
+        If Ix2V2 <= 0 Then STEP_X2 = 1000
         If Ix2V2 > 0 Then STEP_X2 = 1
         If t2 = 0 Then t2 = t1
 
@@ -242,7 +242,7 @@ Partial Public Class Form1
         If ValoresPrimariosToolStripMenuItem.Checked Then VlimX = 10000
         If ValoresPrimariosToolStripMenuItem1.Checked Then VlimX = 10000
 
-        Dim ii As Single
+        Dim ii As Double
         ' Vertical segment at the first threshold, from t1 up to the 100 s top of the Y axis; if
         ' t1 is above 100 this loop adds no points.
         For i = t1 To 100 Step 1
@@ -250,8 +250,8 @@ Partial Public Class Form1
 
         Next i
         ' Horizontal run at t1 between the two thresholds; it is empty when the second threshold
-        ' is below the first. The Single counter accumulates rounding, so the last point may fall
-        ' just short of Ix2V2.
+        ' is below the first. The counter accumulates rounding, so the last point may fall just
+        ' short of Ix2V2.
         For ii = Ix1V1 To Ix2V2 Step STEP_X
             Chart1.Series(_seriesIndex).Points.AddXY(ii, t1)
         Next ii

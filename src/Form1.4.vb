@@ -89,9 +89,9 @@ Partial Public Class Form1
             td_k = 0.01
         End If
 
-        ' Both Ip and TD missing get one combined message. Option Compare Text makes the "EN" test
-        ' case-insensitive, and the same applies to every combo-box comparison below.
-        If Ipp <= 0 And TD <= 0 Then
+        ' A missing Ip, with or without TD, gets one combined message. Option Compare Text makes
+        ' the "EN" test case-insensitive, and the same applies to every combo-box comparison below.
+        If Ipp <= 0 Then
             If Label30.Text = "EN" Then
                 MessageBox.Show("Please Correct: You need a value of at least Ip and TD ", " IMPORTANT", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Else
@@ -143,7 +143,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        Dim i1, i As Single
+        Dim i1 As Double, i As Single
         Dim tp As Single
 
         ' Starting at 1.1 times Ip keeps i at 1.1 or more. This keeps every (i^n - 1) term and the

@@ -46,9 +46,10 @@ Partial Public Class Form1
         Form4_RESULT_NUM.ListView1.Columns.Add("Amp@Vnom", 87, HorizontalAlignment.Center)
         Form4_RESULT_NUM.ListView1.Columns.Add("T en Seg", 80, HorizontalAlignment.Center)
         Form4_RESULT_NUM.ListView1.Columns.Add("Amp@Vref", 108, HorizontalAlignment.Center)
-        ' The first row is the TextBox1 value itself. If that is above the upper limit the loop
-        ' never runs, and only the headers remain. With 100 and a blank limit the rows run 100,
-        ' 105, …, 1000, which is 181 rows.
+        ' The first row is the TextBox1 value itself. If that is above the upper limit, or blank or
+        ' zero, no row is added and only the headers remain. With 100 and a blank limit the rows
+        ' run 100, 105, …, 1000, which is 181 rows.
+        If KV_BASE_GRAFICO = 0 Then Exit Sub
         For I As Single = KV_BASE_GRAFICO To KV_REFERENCIA Step 5
             ' XX is the multiple of the start current. It is exactly 1 on the first row and grows
             ' by 5 / TextBox1 each row.

@@ -41,14 +41,14 @@ Partial Public Class Form1
         Form4_RESULT_NUM.ListView1.Columns.Add("Amp S", 100, HorizontalAlignment.Center)
         ' X steps by 1 and starts at the pickup current, so the first row has ELEVADO = 1. Curves
         ' that divide by ELEVADO^n − 1 give an infinite time there, because floating-point
-        ' division by zero does not throw. If the upper limit is below the pickup, only the
-        ' headers remain.
+        ' division by zero does not throw. If the upper limit is below the pickup, or the pickup
+        ' is blank or zero, only the headers remain.
+        If PU = 0 Then Exit Sub
         For X = limite_inferior_PU To limite_superior_PU
             ' This is the ratio applied to X for the "Amp S" column: 5 / 400 with X = 200 gives
             ' 2.5. It does not depend on X, and a zero divisor gives infinity or NaN in every row.
             ELEVADO_TERMINO_USUARIO = TIEMPO_DEFINIDO / PASOS_AFECTIVOS
-            ' Multiple of pickup: X = 300 with PU = 100 gives 3. A zero pickup makes every row
-            ' infinite or NaN.
+            ' Multiple of pickup: X = 300 with PU = 100 gives 3.
             ELEVADO = X / PU
 
             ' The blocks are independent Ifs, so if more than one matched, the last assignment
@@ -290,7 +290,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
-        ' Only 1 to 19 passes the check below. Blank or non-numeric text reads as 0 and is
+        ' Only 1 to 20 passes the check below. Blank or non-numeric text reads as 0 and is
         ' rejected, and a value beyond the Integer range makes CInt throw.
         _seriesIndex = CInt(Val(TextBox21.Text))
 
@@ -314,7 +314,7 @@ Partial Public Class Form1
                 MessageBox.Show("Favor seleccionar NORMA y/o CURVA", "IMPORTANTE",
                 MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
-        ElseIf _seriesIndex <= 0 Or _seriesIndex >= 20 Then
+        ElseIf _seriesIndex <= 0 Or _seriesIndex > 20 Then
             If Label30.Text = "EN" Then
                 MessageBox.Show("Maximum 20 curves can be plotted", "IMPORTANT",
                 MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -244,6 +244,7 @@ Partial Public Class Form1
         ' No image format is passed here. For a bitmap built in memory, GDI+ falls back to the PNG
         ' encoder, so a name ending in ".jpg" or ".bmp" still gets PNG data.
         Grafica.Save(nombre)
+        Grafica.Dispose()
     End Sub
 
 End Class

@@ -215,9 +215,11 @@ Partial Public Class Form1
         ' only reassigned while hovering a point.
         If point.PointIndex > -1 AndAlso point.ChartArea IsNot Nothing Then
             ' #VALX and #VALY are chart keywords that are filled in per point, and {F} formats
-            ' them as fixed-point numbers.
-            Chart1.Series(PUNTO_DE_LA_NUEVA_SERIE).ToolTip =
-                "I: " & "#VALX{F} Amp" & " , " & "T: " & "#VALY{F} Seg"
+            ' them as fixed-point numbers. A relay number with no series of its own sets none.
+            If PUNTO_DE_LA_NUEVA_SERIE >= 0 And PUNTO_DE_LA_NUEVA_SERIE < Chart1.Series.Count Then
+                Chart1.Series(PUNTO_DE_LA_NUEVA_SERIE).ToolTip =
+                    "I: " & "#VALX{F} Amp" & " , " & "T: " & "#VALY{F} Seg"
+            End If
 
             ' Series 21 is addressed by a fixed index, so the chart must hold at least 22 series.
             Chart1.Series(21).ToolTip =

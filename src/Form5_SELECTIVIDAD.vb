@@ -87,7 +87,7 @@ Public Class Form5_SELECTIVIDAD
 
         Const dt2 As Double = 1.1 ' Grado de certeza es del 10%
         ' The step is in the same units as REL and M_DT2, not in ratio units. The loop variable is
-        ' a Single, so the steps accumulate in single precision.
+        ' a Double, so the steps still advance at currents of millions.
         Const dt As Single = 0.1 ' Incremento para el calculo de los puntos de disparo
 
         '------------------------------------------------------------------------------------------------
@@ -106,7 +106,7 @@ Public Class Form5_SELECTIVIDAD
         ' through the (14 * N1_DT2 - 5) / 9 mapping.
         N1_DT2 = Val(Form1.TextBox2.Text)
 
-        Dim RAP_DT1_DT2, M_DT2 As Single
+        Dim RAP_DT1_DT2 As Single, M_DT2 As Double
 
 
         '------Relacion para DT2 segun %----------
@@ -334,8 +334,9 @@ Public Class Form5_SELECTIVIDAD
                 End If
 
                 ' This is written on every pass. Only the value from the last pass, the highest
-                ' ratio reached, remains after the click.
-                Label2.Text = FormatNumber(Curva_w) ' Valor Aguas Abajo
+                ' ratio reached, remains after the click. Two decimals with a period and no grouping,
+                ' as Val reads them back below.
+                Label2.Text = Curva_w.ToString("0.00", Globalization.CultureInfo.InvariantCulture) ' Valor Aguas Abajo
                 Label9.Text = N1_roto
 
             End If
@@ -536,7 +537,7 @@ Public Class Form5_SELECTIVIDAD
                 ' This block mirrors the selec = 1 table line for line. An edit to one formula
                 ' must be made in both, or the same settings would give different upstream and
                 ' downstream times.
-                Label3.Text = FormatNumber(Curva_w) ' Valor Aguas Arriba
+                Label3.Text = Curva_w.ToString("0.00", Globalization.CultureInfo.InvariantCulture) ' Valor Aguas Arriba
                 Label10.Text = N1_roto
 
             End If
@@ -547,7 +548,7 @@ Public Class Form5_SELECTIVIDAD
             ff = Val(Label3.Text) - Val(Label2.Text)
 
             ' ΔT is the upstream time in Label3 minus the downstream time in Label2, both read
-            ' back from label text, so it uses the values as FormatNumber rounded them. One click
+            ' back from label text, so it uses the values as rounded there. One click
             ' fills only one side, chosen by selec; the other side holds whatever an earlier click
             ' with the other selec left there. For example, T2 0.85 and T1 0.55 give 0.30 and show
             ' green, while 0.15 or 0.45 show red. The limits 0.2 and 0.4 count as green because
@@ -561,7 +562,7 @@ Public Class Form5_SELECTIVIDAD
             ' The text is updated only when the upstream time is positive, but the colour above
             ' changes regardless. Without an upstream time, the old text, or "___" at start, takes
             ' the new colour.
-            If Val(Label3.Text) > 0 Then Label4.Text = FormatNumber(ff)
+            If Val(Label3.Text) > 0 Then Label4.Text = ff.ToString("0.00", Globalization.CultureInfo.InvariantCulture)
 
 
         Next

@@ -28,15 +28,15 @@ Public Class Form7_ARRANQUE
         Form1.Chart1.Series(22).ChartType = DataVisualization.Charting.SeriesChartType.Spline
         Form1.Chart1.Series(22).MarkerColor = Color.Orange
         Form1.Chart1.Series(22).BorderWidth = 2
-        Form1.Chart1.Series(21).MarkerSize = 7
-        Form1.Chart1.Series(21).MarkerStyle = DataVisualization.Charting.MarkerStyle.Circle
+        Form1.Chart1.Series(22).MarkerSize = 7
+        Form1.Chart1.Series(22).MarkerStyle = DataVisualization.Charting.MarkerStyle.Circle
         Form1.Chart1.Series(22).IsVisibleInLegend = False
 
         Form1.Chart1.Series(0).Points.Clear()
         ' The spline joins points in the order added, so this order sets the curve. The last two
         ' share Itotal1 and form a vertical line.
         Form1.Chart1.Series(22).Points.AddXY(Imax1, 0.01)
-        Form1.Chart1.Series(22).Points.AddXY(Imax2, 4)
+        Form1.Chart1.Series(22).Points.AddXY(Imax2, 0.4)
         Form1.Chart1.Series(22).Points.AddXY(Imax3, 1)
         Form1.Chart1.Series(22).Points.AddXY(Imax4, 3)
         Form1.Chart1.Series(22).Points.AddXY(Imax5, 3)
@@ -80,6 +80,7 @@ Public Class Form7_ARRANQUE
         e.Graphics.DrawLine(Pp, 380, 180, 380, 230)
         e.Graphics.DrawLine(Pp, 110, 180, 380, 180)
         e.Graphics.DrawLine(Pp, 245, 180, 245, 80)
+        Pp.Dispose()
 
     End Sub
 

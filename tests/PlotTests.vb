@@ -29,6 +29,10 @@ Public Class PlotTests
         Assert.Contains(points, Function(p) p.XValue = 10 And Math.Abs(p.YValues(0) - 0.1) < 0.001)
         Assert.Equal(100, points.Last().XValue, 4)
         Assert.Equal(0.1, points.Last().YValues(0), 4)
+
+        ' A negative threshold, second one empty: refused, and the steps end.
+        SetCurve(f, f.RadioButton1, "ANSI", "TIEMPO DEFINIDO", "-2", "0.5")
+        Assert.Equal(1, Warnings(Sub() f.ToolStripButton1.PerformClick()))
     End Sub
 
     <Fact>
@@ -38,7 +42,8 @@ Public Class PlotTests
         Assert.Equal(1, Warnings(Sub() f.ToolStripButton1.PerformClick()))
 
         Dim cases As New List(Of Action(Of Form1)) From {
-            Sub(x) x.TextBox21.Text = "20",
+            Sub(x) x.TextBox21.Text = "21",
+            Sub(x) x.TextBox1.Text = "",
             Sub(x) x.TextBox2.Text = "",
             Sub(x) x.TextBox3.Text = "0.5",
             Sub(x) SetCurve(x, x.RadioButton4, "ANSI", "MUY INVERSA", "1", "0.3"),

@@ -65,6 +65,45 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Sub EveryPointNeedsThePickupReadsItAsTypedAndGetsItsOwnCurveTime()
+        Dim f = NewMain()
+        Dim points = {(f.CheckBox1, f.TextBox5, f.TextBox6), (f.CheckBox2, f.TextBox11, f.TextBox12),
+            (f.CheckBox3, f.TextBox13, f.TextBox14), (f.CheckBox4, f.TextBox15, f.TextBox16),
+            (f.CheckBox5, f.TextBox17, f.TextBox18), (f.CheckBox6, f.TextBox20, f.TextBox22)}
+        For Each p In points
+            p.Item1.Checked = True
+            p.Item2.Text = "1"
+            p.Item3.Text = "1"
+        Next
+        Dim rows = Forms.Form8_PUNTOS.ListView1.Items
+
+        SetCurve(f, f.RadioButton1, "IEC", "NORMAL INVERSA", "", "0.1")
+        Assert.Equal(6, Warnings(Sub() f.ToolStripButton5.PerformClick()))
+        Assert.Equal(0, rows.Count)
+
+        ' A pickup typed with a period, on a system whose decimal mark is a comma.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+        Try
+            SetCurve(f, f.RadioButton1, "IEC", "NORMAL INVERSA", "0.5", "0.1")
+            f.ToolStripButton5.PerformClick()
+            Assert.Equal(6, rows.Count)
+            For Each row As ListViewItem In rows
+                Assert.Equal(IecNormal(2, 0.1), CDbl(row.SubItems(3).Text), 3)
+            Next
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+
+        ' A curve with no formula for the points carries no time over from the last one.
+        f.ComboBox2.SelectedItem = "TIEMPO DEFINIDO"
+        f.ToolStripButton5.PerformClick()
+        For Each row As ListViewItem In rows
+            Assert.Equal("0", row.SubItems(3).Text)
+        Next
+    End Sub
+
+    <Fact>
     Sub ReportPagePrintsWhatWasTyped()
         Dim f = NewMain()
         SetCurve(f, f.RadioButton1, "IEC", "NORMAL INVERSA", "1", "0.1")

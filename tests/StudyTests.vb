@@ -2,22 +2,37 @@ Public Class StudyTests
 
     <Fact>
     Sub SelectivityGivesDeltaTAndItsColour()
-        Dim f = NewMain()
-        Dim study = Forms.Form5_SELECTIVIDAD
-        study.Show()
-        study.TextBox1.Text = "10"
-        SetCurve(f, f.RadioButton1, "IEC", "NORMAL INVERSA", "1", "0.1", relay:="1")
-        study.ToolStripButton1.PerformClick()
-        Assert.Equal(IecNormal(10, 0.1), Val(study.Label2.Text), 1)
-
-        For Each dial In {"0.2", "0.15"}
-            SetCurve(f, f.RadioButton1, "IEC", "NORMAL INVERSA", "1", dial, relay:="2")
+        ' On a system whose decimal mark is a comma.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+        Try
+            Dim f = NewMain()
+            Dim study = Forms.Form5_SELECTIVIDAD
+            study.Show()
+            study.TextBox1.Text = "10"
+            SetCurve(f, f.RadioButton1, "IEC", "NORMAL INVERSA", "1", "0.1", relay:="1")
             study.ToolStripButton1.PerformClick()
-            Assert.Equal(IecNormal(10, Val(dial)), Val(study.Label3.Text), 1)
-            Dim deltaT = Val(study.Label3.Text) - Val(study.Label2.Text)
-            Assert.Equal(deltaT, Val(study.Label4.Text), 3)
-            Assert.Equal(If(deltaT >= 0.2, Color.Green, Color.Red), study.Label4.ForeColor)
-        Next
+            Assert.Equal(IecNormal(10, 0.1), Val(study.Label2.Text), 1)
+
+            For Each dial In {"0.2", "0.15"}
+                SetCurve(f, f.RadioButton1, "IEC", "NORMAL INVERSA", "1", dial, relay:="2")
+                study.ToolStripButton1.PerformClick()
+                Assert.Equal(IecNormal(10, Val(dial)), Val(study.Label3.Text), 1)
+                Dim deltaT = Val(study.Label3.Text) - Val(study.Label2.Text)
+                Assert.Equal(deltaT, Val(study.Label4.Text), 3)
+                Assert.Equal(If(deltaT >= 0.2, Color.Green, Color.Red), study.Label4.ForeColor)
+            Next
+
+            ' A fault current that the voltage ratio scales past two million.
+            SetCurve(f, f.RadioButton1, "IEC", "NORMAL INVERSA", "2000", "0.1", relay:="1")
+            f.TextBox10.Text = "138000"
+            f.TextBox9.Text = "120"
+            study.TextBox1.Text = "2530001"
+            study.ToolStripButton1.PerformClick()
+            Assert.Equal(IecNormal(1.1, 0.1), Val(study.Label2.Text), 1)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
@@ -43,6 +58,8 @@ Public Class StudyTests
         Assert.Equal(7, curve.Count)
         Assert.Equal({650.0, 0.01}, {curve(0).XValue, curve(0).YValues(0)})
         Assert.Equal({150.0, 80.0}, {curve(6).XValue, curve(6).YValues(0)})
+        Dim times = curve.Select(Function(p) p.YValues(0)).ToList()
+        Assert.Equal(times.OrderBy(Function(t) t), times)
         Assert.Contains("150", loads.Result.Text)
 
         loads.ToolStripButton2.PerformClick()
