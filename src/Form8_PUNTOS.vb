@@ -4,7 +4,7 @@ Imports System.Drawing.Printing
 ''' Test report. Form1.ToolStripButton5 fills ListView1 with one row per checked test point and
 ''' shows this form; the user types the installation, device and test equipment data and notes,
 ''' then prints one page. Label26-Label28 and Label30-Label38 are not shown on screen: they hold
-''' the printed headings, which Form1.10.vb and Form1.11.vb translate.
+''' the printed headings, which Form1.English.vb and Form1.Spanish.vb translate.
 ''' </summary>
 Public Class Form8_PUNTOS
 
