@@ -9,22 +9,20 @@ Partial Public Class Form1
     ''' fail mark to the results list. Each call adds a new row, even for a repeated point.
     ''' </summary>
     Private Sub RESULTADOS_PTO3()
-        Dim Ipunto, TMS, DIA3, DI3, X3, Yt3 As Single
-        Dim PICKUP_PTO3 As Integer
+        Dim I3, TMS, TC_PRIMARIO, TC_SECUNDARIO, RELACION_TC, T3 As Single
         ' Val returns 0 for blank or non-numeric text instead of raising an error.
-        PICKUP_PTO3 = CInt(Val(TextBox21.Text))
-        TMS = CSng(Val(TextBox2.Text))
-        DIA3 = CSng(Val(TextBox7.Text)) ' Seteo               '
-        DI3 = CSng(Val(TextBox8.Text))  ' Pickup
+        TMS = Val(TextBox2.Text)
+        TC_PRIMARIO = Val(TextBox7.Text)
+        TC_SECUNDARIO = Val(TextBox8.Text)
         ' This ratio scales the current for the seventh column. For example, 100 / 5 = 20, so a
         ' point at 2 gives 40. If TextBox8 is zero, this gives Infinity or NaN and no error is
         ' raised.
-        X3 = DIA3 / DI3
-        Ipunto = CSng(Val(TextBox13.Text))
-        Yt3 = CSng(Val(TextBox14.Text))
-        ' Val turns blank or non-numeric text into 0, so those inputs also stop here. Checking Yt3
-        ' here also means the division by Yt3 further down never divides by zero.
-        If Ipunto = 0 Or Yt3 = 0 Or Val(TextBox1.Text) = 0 Then
+        RELACION_TC = TC_PRIMARIO / TC_SECUNDARIO
+        I3 = Val(TextBox13.Text)
+        T3 = Val(TextBox14.Text)
+        ' Val turns blank or non-numeric text into 0, so those inputs also stop here. Checking T3
+        ' here also means the division by T3 further down never divides by zero.
+        If I3 = 0 Or T3 = 0 Or Val(TextBox1.Text) = 0 Then
             ' Option Compare Text makes this comparison and all the combo box checks below
             ' case-insensitive.
             If Label30.Text = "EN" Then
@@ -35,7 +33,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         Dim M As Single
-        ' Read with Val, like Ipunto. For a positive time, M must be above 1 on the power-law
+        ' Read with Val, like I3. For a positive time, M must be above 1 on the power-law
         ' curves. At exactly 1 their denominator is zero.
         M = Val(TextBox13.Text) / Val(TextBox1.Text)
         Y2T = 0
@@ -367,26 +365,26 @@ Partial Public Class Form1
         End If
         ' The sub-items must be added in the same order as the columns of the results list: label,
         ' current, measured time, expected time, tolerance, error, scaled current, mark.
-        Dim lvwItem As New ListViewItem(Label28.Text)
-        lvwItem.SubItems.Add(CStr(Ipunto))
-        lvwItem.SubItems.Add(CStr(Yt3))
-        lvwItem.SubItems.Add(CStr(Y2T))
-        lvwItem.SubItems.Add(CStr(_tolerance))
+        Dim ITEM3 As New ListViewItem(Label28.Text)
+        ITEM3.SubItems.Add(CStr(I3))
+        ITEM3.SubItems.Add(CStr(T3))
+        ITEM3.SubItems.Add(CStr(Y2T))
+        ITEM3.SubItems.Add(CStr(_tolerance))
         ' The error is relative to the measured time, not the expected time. Example: measured 1.1
         ' s and expected 1.0 s gives (1.1 - 1.0) / 1.1 * 100 = 9.09 %. A positive value means the
         ' measured time was longer than the expected time.
-        DIFF_PTO3 = ((Yt3 - Y2T) / Yt3) * 100
-        lvwItem.SubItems.Add(CStr(DIFF_PTO3))
-        lvwItem.SubItems.Add(CStr(Ipunto * X3))
+        DIFF_PTO3 = ((T3 - Y2T) / T3) * 100
+        ITEM3.SubItems.Add(CStr(DIFF_PTO3))
+        ITEM3.SubItems.Add(CStr(I3 * RELACION_TC))
         ' The pass band includes its limits. With a tolerance of 5, errors of exactly 5 or -5
         ' pass. The tolerance is a whole number of percent. A NaN error fails neither test, so it
         ' gets the pass mark.
         If DIFF_PTO3 > _tolerance Or DIFF_PTO3 < -_tolerance Then
-            lvwItem.SubItems.Add(NOP)
+            ITEM3.SubItems.Add(NOP)
         Else
-            lvwItem.SubItems.Add(_squareRootSymbol)
+            ITEM3.SubItems.Add(_squareRootSymbol)
         End If
         ' Rows are only ever appended to this list. Repeated points are not merged or removed.
-        Form8_PUNTOS.ListView1.Items.Add(lvwItem)
+        Form8_PUNTOS.ListView1.Items.Add(ITEM3)
     End Sub
 End Class

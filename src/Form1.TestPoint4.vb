@@ -12,23 +12,20 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub RESULTADOS_PTO4()
 
-        Dim TMAX As Integer
-        TMAX = Val(TextBox21.Text)
-
-        Dim TMIN As Single
-        TMIN = Val(TextBox2.Text)
+        Dim TD As Single
+        TD = Val(TextBox2.Text)
 
 
-        Dim IFBase As Single
-        IFBase = Val(TextBox7.Text)
+        Dim TC_PRIMARIO As Single
+        TC_PRIMARIO = Val(TextBox7.Text)
 
-        Dim KVBase As Single
-        KVBase = Val(TextBox8.Text)
+        Dim TC_SECUNDARIO As Single
+        TC_SECUNDARIO = Val(TextBox8.Text)
 
-        Dim IFBasePrim As Single
-        ' Factor for the primary-current column, e.g. 1000 / 13.8 = 72.46. This is Single
-        ' division, so a KVBase of 0 gives Infinity or NaN rather than an exception.
-        IFBasePrim = IFBase / KVBase
+        Dim RELACION_TC As Single
+        ' Factor for the primary-current column, e.g. 400 / 5 = 80. This is Single
+        ' division, so a TC_SECUNDARIO of 0 gives Infinity or NaN rather than an exception.
+        RELACION_TC = TC_PRIMARIO / TC_SECUNDARIO
         ' ------------ PUNTO 4 --------------------
         ' VALORES DE I Y T BASICOS, LUEGO LA FALLA MULTIPLICADA 
 
@@ -52,184 +49,184 @@ Partial Public Class Form1
         End If
 
         ' Multiple of pickup, M = test current / TextBox1, e.g. 5 / 1 = 5, read with Val as above.
-        Dim FALLA_MULTILIN As Single = (Val(TextBox15.Text) / Val(TextBox1.Text))
+        Dim M As Single = (Val(TextBox15.Text) / Val(TextBox1.Text))
         Y2T = 0
         '-----------------------------   FINAL  ---------------------------------
         ' ----------- CALCULOS MATEMATICOS  PARA PUNTO MULTIPLO   
         If OPCION_SIEMENS And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "NORMAL INVERSA" AndAlso CheckBox4.Checked Then
             ' The M^p - 1 forms have a pole at M = 1 and turn negative below it, so test points
             ' must lie above pickup.
-            Y2T = ((8.9341 / (FALLA_MULTILIN ^ 2.0938 - 1)) + 0.17966) * (TMIN)
+            Y2T = ((8.9341 / (M ^ 2.0938 - 1)) + 0.17966) * (TD)
         End If
         If OPCION_SIEMENS And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "INVERSA CORTA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.2663 / (FALLA_MULTILIN ^ 1.2969 - 1)) + 0.03393) * (TMIN)
+            Y2T = ((0.2663 / (M ^ 1.2969 - 1)) + 0.03393) * (TD)
         End If
         If OPCION_SIEMENS And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "INVERSA LARGA" AndAlso CheckBox4.Checked Then
-            Y2T = ((5.6143 / (FALLA_MULTILIN - 1) + 2.18592)) * (TMIN)
+            Y2T = ((5.6143 / (M - 1) + 2.18592)) * (TD)
         End If
         If OPCION_SIEMENS And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "MODERAD. INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.0103 / (FALLA_MULTILIN ^ 0.02 - 1)) + 0.0228) * TMIN
+            Y2T = ((0.0103 / (M ^ 0.02 - 1)) + 0.0228) * TD
         End If
         If OPCION_SIEMENS And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((3.922 / (FALLA_MULTILIN ^ 2 - 1)) + 0.0982) * TMIN
+            Y2T = ((3.922 / (M ^ 2 - 1)) + 0.0982) * TD
         End If
         If OPCION_SIEMENS And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((5.64 / (FALLA_MULTILIN ^ 2 - 1)) + 0.02434) * TMIN
+            Y2T = ((5.64 / (M ^ 2 - 1)) + 0.02434) * TD
         End If
         If OPCION_SIEMENS And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "INVERSA DEFINIDA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.4797 / (FALLA_MULTILIN ^ 1.5625 - 1)) + 0.21359) * TMIN
+            Y2T = ((0.4797 / (M ^ 1.5625 - 1)) + 0.21359) * TD
         End If
         If OPCION_SIEMENS And (ComboBox1.Text = "IEC") And ComboBox2.Text = "NORMAL INVERSA" AndAlso CheckBox4.Checked Then
-            ' Example: M = 2 and TMIN = 0.1 give 2^0.02 ≈ 1.01396, then 0.14 / 0.01396 ≈ 10.03,
+            ' Example: M = 2 and TD = 0.1 give 2^0.02 ≈ 1.01396, then 0.14 / 0.01396 ≈ 10.03,
             ' times 0.1 ≈ 1.003 s.
-            Y2T = ((0.14 / (FALLA_MULTILIN ^ 0.02 - 1))) * TMIN
+            Y2T = ((0.14 / (M ^ 0.02 - 1))) * TD
         End If
         If OPCION_SIEMENS And (ComboBox1.Text = "IEC") And ComboBox2.Text = "INVERSA CORTA" AndAlso CheckBox4.Checked Then
-            Y2T = ((13.5 / (FALLA_MULTILIN ^ 1 - 1))) * TMIN
+            Y2T = ((13.5 / (M ^ 1 - 1))) * TD
         End If
         If OPCION_SIEMENS And (ComboBox1.Text = "IEC") And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((80 / (FALLA_MULTILIN ^ 2 - 1))) * TMIN
+            Y2T = ((80 / (M ^ 2 - 1))) * TD
         End If
         If OPCION_SIEMENS And (ComboBox1.Text = "IEC") And ComboBox2.Text = "INVERSA LARGA" AndAlso CheckBox4.Checked Then
-            Y2T = ((120 / (FALLA_MULTILIN ^ 1 - 1))) * TMIN
+            Y2T = ((120 / (M ^ 1 - 1))) * TD
         End If
         '------------------------------- SCHNEIDER ---------------------------------------------------
         If OPCION_SCHNEIDER And (ComboBox1.Text = "IEEE") And ComboBox2.Text = "INVERSA MODERADA" AndAlso CheckBox4.Checked Then '    TD=0,05  
-            ' Schneider curves divide TMIN by a per-curve constant before using it as the
-            ' multiplier, so a TMIN of 0.241 scales this curve by exactly 1. ULTRA INVERSA below
-            ' uses TMIN unscaled.
-            Y2T = ((0.01 / (FALLA_MULTILIN ^ 0.02 - 1)) + 0.023) * (TMIN / 0.241)
+            ' Schneider curves divide TD by a per-curve constant before using it as the
+            ' multiplier, so a TD of 0.241 scales this curve by exactly 1. ULTRA INVERSA below
+            ' uses TD unscaled.
+            Y2T = ((0.01 / (M ^ 0.02 - 1)) + 0.023) * (TD / 0.241)
         End If
         If OPCION_SCHNEIDER And (ComboBox1.Text = "IEEE") And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox4.Checked Then '     TD=0,05  
-            Y2T = ((3.922 / (FALLA_MULTILIN ^ 2 - 1)) + 0.098) * (TMIN / 0.138)
+            Y2T = ((3.922 / (M ^ 2 - 1)) + 0.098) * (TD / 0.138)
         End If
         If OPCION_SCHNEIDER And (ComboBox1.Text = "IEEE") And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox4.Checked Then '    TD=0,05  
-            Y2T = ((5.64 / (FALLA_MULTILIN ^ 2 - 1)) + 0.0243) * (TMIN / 0.081)
+            Y2T = ((5.64 / (M ^ 2 - 1)) + 0.0243) * (TD / 0.081)
         End If
         If OPCION_SCHNEIDER And (ComboBox1.Text = "IEC") And ComboBox2.Text = "INVERSA/A" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.14 / (FALLA_MULTILIN ^ 0.02 - 1))) * (TMIN / 2.97)
+            Y2T = ((0.14 / (M ^ 0.02 - 1))) * (TD / 2.97)
         End If
         If OPCION_SCHNEIDER And (ComboBox1.Text = "IEC") And ComboBox2.Text = "MUY INVERSA/B" AndAlso CheckBox4.Checked Then
-            Y2T = ((13.5 / (FALLA_MULTILIN - 1))) * (TMIN / 1.5)
+            Y2T = ((13.5 / (M - 1))) * (TD / 1.5)
         End If
         '---------------------------------------
         If OPCION_SCHNEIDER And (ComboBox1.Text = "IEC") And ComboBox2.Text = "INVERSA LARGA/B" AndAlso CheckBox4.Checked Then
-            Y2T = ((120 / (FALLA_MULTILIN - 1))) * (TMIN / 13.33)
+            Y2T = ((120 / (M - 1))) * (TD / 13.33)
         End If
         If OPCION_SCHNEIDER And (ComboBox1.Text = "IEC") And ComboBox2.Text = "EXTREMADAMENTE INVERSA/C" AndAlso CheckBox4.Checked Then
-            Y2T = ((80 / (FALLA_MULTILIN ^ 2 - 1))) * (TMIN / 0.808)
+            Y2T = ((80 / (M ^ 2 - 1))) * (TD / 0.808)
         End If
         If OPCION_SCHNEIDER And (ComboBox1.Text = "IEC") And ComboBox2.Text = "ULTRA INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((315.2 / (FALLA_MULTILIN ^ 2.5 - 1))) * (TMIN)
+            Y2T = ((315.2 / (M ^ 2.5 - 1))) * (TD)
         End If
         If OPCION_SCHNEIDER And (ComboBox1.Text = "IAC") And ComboBox2.Text = "INVERSA" AndAlso CheckBox4.Checked Then
             ' Polynomial form in M minus an offset. It is singular at M = 0.8 here, and at 0.1 and
             ' 0.62 in the next two curves, so M must stay clear of those values.
-            Y2T = ((0.863 / (FALLA_MULTILIN - 0.8) + (-0.418 / (FALLA_MULTILIN - 0.8) ^ 2) + (0.195 / (FALLA_MULTILIN - 0.8) ^ 3) + 0.208)) * (TMIN / 0.297)
+            Y2T = ((0.863 / (M - 0.8) + (-0.418 / (M - 0.8) ^ 2) + (0.195 / (M - 0.8) ^ 3) + 0.208)) * (TD / 0.297)
         End If
         If OPCION_SCHNEIDER And (ComboBox1.Text = "IAC") And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.795 / (FALLA_MULTILIN - 0.1) + (-1.288 / (FALLA_MULTILIN - 0.1) ^ 2) + (7.958 / (FALLA_MULTILIN - 0.1) ^ 3) + 0.09)) * (TMIN / 0.165)
+            Y2T = ((0.795 / (M - 0.1) + (-1.288 / (M - 0.1) ^ 2) + (7.958 / (M - 0.1) ^ 3) + 0.09)) * (TD / 0.165)
         End If
         If OPCION_SCHNEIDER And (ComboBox1.Text = "IAC") And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.638 / (FALLA_MULTILIN - 0.62) + (1.787 / (FALLA_MULTILIN - 0.62) ^ 2) + (0.246 / (FALLA_MULTILIN - 0.62) ^ 3) + 0.004)) * (TMIN / 0.092)
+            Y2T = ((0.638 / (M - 0.62) + (1.787 / (M - 0.62) ^ 2) + (0.246 / (M - 0.62) ^ 3) + 0.004)) * (TD / 0.092)
         End If
         '------------------------------- FIN DE CALCULOS MATEMATICOS PARA SCHNEIDER ---------------------------------------------------
         ' ------------------ SEL ---------------------------
         If OPCION_SEL And (ComboBox1.Text = "Curvas US") And ComboBox2.Text = "U1-MODERAD. INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.0104 / (FALLA_MULTILIN ^ 0.02 - 1)) + 0.0226) * (TMIN)
+            Y2T = ((0.0104 / (M ^ 0.02 - 1)) + 0.0226) * (TD)
         End If
         If OPCION_SEL And (ComboBox1.Text = "Curvas US") And ComboBox2.Text = "U2-INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((5.95 / (FALLA_MULTILIN ^ 2 - 1)) + 0.18) * (TMIN)
+            Y2T = ((5.95 / (M ^ 2 - 1)) + 0.18) * (TD)
         End If
         If OPCION_SEL And (ComboBox1.Text = "Curvas US") And ComboBox2.Text = "U3-MUY INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((3.88 / (FALLA_MULTILIN ^ 2 - 1)) + 0.0963) * TMIN
+            Y2T = ((3.88 / (M ^ 2 - 1)) + 0.0963) * TD
         End If
         If OPCION_SEL And (ComboBox1.Text = "Curvas US") And ComboBox2.Text = "U4-EXTREM. INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((5.67 / (FALLA_MULTILIN ^ 2 - 1)) + 0.0352) * TMIN
+            Y2T = ((5.67 / (M ^ 2 - 1)) + 0.0352) * TD
         End If
         If OPCION_SEL And (ComboBox1.Text = "Curvas US") And ComboBox2.Text = "U5-CORTO TIEMPO INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.00342 / (FALLA_MULTILIN ^ 0.02 - 1)) + 0.00262) * TMIN
+            Y2T = ((0.00342 / (M ^ 0.02 - 1)) + 0.00262) * TD
         End If
         If OPCION_SEL And (ComboBox1.Text = "IEC") And ComboBox2.Text = "C1-ESTANDARD INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.14 / (FALLA_MULTILIN ^ 0.02 - 1))) * TMIN
+            Y2T = ((0.14 / (M ^ 0.02 - 1))) * TD
         End If
         If OPCION_SEL And (ComboBox1.Text = "IEC") And ComboBox2.Text = "C2-MUY INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((13.5 / (FALLA_MULTILIN - 1))) * TMIN
+            Y2T = ((13.5 / (M - 1))) * TD
         End If
         If OPCION_SEL And (ComboBox1.Text = "IEC") And ComboBox2.Text = "C3-EXTREM. INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((80 / (FALLA_MULTILIN ^ 2 - 1))) * TMIN
+            Y2T = ((80 / (M ^ 2 - 1))) * TD
         End If
         If OPCION_SEL And (ComboBox1.Text = "IEC") And ComboBox2.Text = "C4-LARGO TIEMPO INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((120 / (FALLA_MULTILIN ^ 1 - 1))) * TMIN
+            Y2T = ((120 / (M ^ 1 - 1))) * TD
         End If
         If OPCION_SEL And (ComboBox1.Text = "IEC") And ComboBox2.Text = "C5-CORTO TIEMPO INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.05 / (FALLA_MULTILIN ^ 0.04 - 1))) * TMIN
+            Y2T = ((0.05 / (M ^ 0.04 - 1))) * TD
         End If
         ' ------------------ ABB --------------------------- 
         If OPCION_ABB And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox4.Checked Then
-            ' ABB ANSI curves map TMIN linearly. (14 × TMIN − 5) / 9 gives 1 at TMIN = 1 and 0
-            ' near TMIN = 0.357, and any smaller TMIN makes the time negative.
-            Y2T = ((6.407 / (FALLA_MULTILIN ^ 2 - 1)) + 0.025) * (((14 * TMIN) - 5) / 9)
+            ' ABB ANSI curves map TD linearly. (14 × TD − 5) / 9 gives 1 at TD = 1 and 0
+            ' near TD = 0.357, and any smaller TD makes the time negative.
+            Y2T = ((6.407 / (M ^ 2 - 1)) + 0.025) * (((14 * TD) - 5) / 9)
         End If
         If OPCION_ABB And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((2.855 / (FALLA_MULTILIN ^ 2 - 1)) + 0.0712) * (((14 * TMIN) - 5) / 9)
+            Y2T = ((2.855 / (M ^ 2 - 1)) + 0.0712) * (((14 * TD) - 5) / 9)
         End If
         If OPCION_ABB And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.0086 / (FALLA_MULTILIN ^ 0.02 - 1)) + 0.0185) * (((14 * TMIN) - 5) / 9)
+            Y2T = ((0.0086 / (M ^ 0.02 - 1)) + 0.0185) * (((14 * TD) - 5) / 9)
         End If
         If OPCION_ABB And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "CORTO TIEMPO INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.00172 / (FALLA_MULTILIN ^ 0.02 - 1)) + 0.0037) * (((14 * TMIN) - 5) / 9)
+            Y2T = ((0.00172 / (M ^ 0.02 - 1)) + 0.0037) * (((14 * TD) - 5) / 9)
         End If
         If OPCION_ABB And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "CORTO TIEMPO EXTREM INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((1.281 / (FALLA_MULTILIN ^ 2 - 1)) + 0.005) * (((14 * TMIN) - 5) / 9)
+            Y2T = ((1.281 / (M ^ 2 - 1)) + 0.005) * (((14 * TD) - 5) / 9)
         End If
         If OPCION_ABB And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "LARGO TIEMPO MUY INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((28.55 / (FALLA_MULTILIN ^ 2 - 1)) + 0.712) * (((14 * TMIN) - 5) / 9)
+            Y2T = ((28.55 / (M ^ 2 - 1)) + 0.712) * (((14 * TD) - 5) / 9)
         End If
         If OPCION_ABB And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "LARGO TIEMPO EXTREM INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((64.07 / (FALLA_MULTILIN ^ 2 - 1)) + 0.25) * (((14 * TMIN) - 5) / 9)
+            Y2T = ((64.07 / (M ^ 2 - 1)) + 0.25) * (((14 * TD) - 5) / 9)
         End If
         If OPCION_ABB And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "LARGO TIEMPO INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.086 / (FALLA_MULTILIN ^ 0.02 - 1)) + 0.185) * (((14 * TMIN) - 5) / 9)
+            Y2T = ((0.086 / (M ^ 0.02 - 1)) + 0.185) * (((14 * TD) - 5) / 9)
         End If
         If OPCION_ABB And (ComboBox1.Text = "IEC") And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((80 / (FALLA_MULTILIN ^ 2 - 1))) * TMIN
+            Y2T = ((80 / (M ^ 2 - 1))) * TD
         End If
         If OPCION_ABB And (ComboBox1.Text = "IEC") And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((13.5 / (FALLA_MULTILIN - 1))) * TMIN
+            Y2T = ((13.5 / (M - 1))) * TD
         End If
         If OPCION_ABB And (ComboBox1.Text = "IEC") And ComboBox2.Text = "INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.14 / (FALLA_MULTILIN ^ 0.02 - 1))) * TMIN
+            Y2T = ((0.14 / (M ^ 0.02 - 1))) * TD
         End If
         If OPCION_ABB And (ComboBox1.Text = "IEC") And ComboBox2.Text = "LARGO TIEMPO INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((120 / (FALLA_MULTILIN ^ 1 - 1))) * TMIN
+            Y2T = ((120 / (M ^ 1 - 1))) * TD
         End If
         ' --------------------------------------- MULTILIN ---------------------------------------------------------------
         If OPCION_MULTILIN And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "EXTREMADAMENTE INVERSA" AndAlso CheckBox4.Checked Then
             ' Same polynomial form as the IAC curves, with poles at M = 0.5, 0.34, 0.3 and 0.8 for
             ' the four ANSI curves.
-            Y2T = ((0.2294 / (FALLA_MULTILIN - 0.5) + (3.0094 / (FALLA_MULTILIN - 0.5) ^ 2) + (0.7222 / (FALLA_MULTILIN - 0.5) ^ 3) + 0.0399)) * (TMIN)
+            Y2T = ((0.2294 / (M - 0.5) + (3.0094 / (M - 0.5) ^ 2) + (0.7222 / (M - 0.5) ^ 3) + 0.0399)) * (TD)
         End If
         If OPCION_MULTILIN And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "MUY INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.7989 / (FALLA_MULTILIN - 0.34) + (-0.284 / (FALLA_MULTILIN - 0.34) ^ 2) + (4.0505 / (FALLA_MULTILIN - 0.34) ^ 3) + 0.0615)) * (TMIN)
+            Y2T = ((0.7989 / (M - 0.34) + (-0.284 / (M - 0.34) ^ 2) + (4.0505 / (M - 0.34) ^ 3) + 0.0615)) * (TD)
         End If
         If OPCION_MULTILIN And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "NORMAL INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((2.2614 / (FALLA_MULTILIN - 0.3) + (-4.1899 / (FALLA_MULTILIN - 0.3) ^ 2) + (9.1272 / (FALLA_MULTILIN - 0.3) ^ 3) + 0.0274)) * (TMIN)
+            Y2T = ((2.2614 / (M - 0.3) + (-4.1899 / (M - 0.3) ^ 2) + (9.1272 / (M - 0.3) ^ 3) + 0.0274)) * (TD)
         End If
         If OPCION_MULTILIN And (ComboBox1.Text = "ANSI") And ComboBox2.Text = "MODERAD. INVERSA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.6791 / (FALLA_MULTILIN - 0.8) + (-0.08 / (FALLA_MULTILIN - 0.8) ^ 2) + (0.1271 / (FALLA_MULTILIN - 0.8) ^ 3) + 0.1735)) * (TMIN)
+            Y2T = ((0.6791 / (M - 0.8) + (-0.08 / (M - 0.8) ^ 2) + (0.1271 / (M - 0.8) ^ 3) + 0.1735)) * (TD)
         End If
         If OPCION_MULTILIN And (ComboBox1.Text = "IEC") And ComboBox2.Text = "CURVA A" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.14 / (FALLA_MULTILIN ^ 0.02 - 1))) * TMIN
+            Y2T = ((0.14 / (M ^ 0.02 - 1))) * TD
         End If
         If OPCION_MULTILIN And (ComboBox1.Text = "IEC") And ComboBox2.Text = "CURVA B" AndAlso CheckBox4.Checked Then
-            Y2T = ((13.5 / (FALLA_MULTILIN - 1))) * TMIN
+            Y2T = ((13.5 / (M - 1))) * TD
         End If
         If OPCION_MULTILIN And (ComboBox1.Text = "IEC") And ComboBox2.Text = "CURVA C" AndAlso CheckBox4.Checked Then
-            Y2T = ((80 / (FALLA_MULTILIN ^ 2 - 1))) * TMIN
+            Y2T = ((80 / (M ^ 2 - 1))) * TD
         End If
         If OPCION_MULTILIN And (ComboBox1.Text = "IEC") And ComboBox2.Text = "INVERSA CORTA" AndAlso CheckBox4.Checked Then
-            Y2T = ((0.05 / (FALLA_MULTILIN ^ 0.04 - 1))) * TMIN
+            Y2T = ((0.05 / (M ^ 0.04 - 1))) * TD
         End If
 
         ' ============== AGREGAR VALOR A LA LISTA ===============
@@ -247,7 +244,7 @@ Partial Public Class Form1
         ' Deviation is taken relative to the measured time. T4 = 1.1 s and Y2T = 1.0 s give +9.09
         ' %, and a positive value means the measured time exceeded the curve.
         ITEM4.SubItems.Add(DIFF_PTO4)
-        ITEM4.SubItems.Add((I4 * IFBasePrim))
+        ITEM4.SubItems.Add((I4 * RELACION_TC))
 
         ' Outside ±_tolerance the row gets NOP; exactly at the bound it passes. With a tolerance
         ' of 5, a deviation of 9.09 % adds NOP.

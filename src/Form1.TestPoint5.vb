@@ -9,14 +9,12 @@ Partial Public Class Form1
 
 
     Private Sub RESULTADOS_PTO5()
-        Dim AUX_REL As Integer = Val(TextBox21.Text)
-
         Dim TD5 As Single = Val(TextBox2.Text)
-        Dim TAP5 As Single = Val(TextBox7.Text)
-        Dim TIN5 As Single = Val(TextBox8.Text)
+        Dim TC_PRIMARIO As Single = Val(TextBox7.Text)
+        Dim TC_SECUNDARIO As Single = Val(TextBox8.Text)
         ' Scales the test current in column seven of the row. If TextBox8 reads zero, the Single
         ' division gives Infinity or NaN rather than an error.
-        Dim MP5 As Single = TAP5 / TIN5
+        Dim RELACION_TC As Single = TC_PRIMARIO / TC_SECUNDARIO
 
         Dim I5 As Single = Val(TextBox17.Text)
         Dim T5 As Single = Val(TextBox18.Text)
@@ -219,28 +217,28 @@ Partial Public Class Form1
 
         ' Row columns, in order: label, test current, measured time, expected time, tolerance, %
         ' error, scaled current, pass/fail mark.
-        Dim TABLA9 As New ListViewItem(Label34.Text)
-        TABLA9.SubItems.Add(I5)
-        TABLA9.SubItems.Add(T5)
-        TABLA9.SubItems.Add(Y2T)
-        TABLA9.SubItems.Add(_tolerance)
+        Dim ITEM5 As New ListViewItem(Label34.Text)
+        ITEM5.SubItems.Add(I5)
+        ITEM5.SubItems.Add(T5)
+        ITEM5.SubItems.Add(Y2T)
+        ITEM5.SubItems.Add(_tolerance)
         ' The error is relative to the measured time, not the expected one. For example, T5 = 10.5
         ' and Y2T = 10 give (0.5 / 10.5) * 100 = 4.76 %.
         DIFF_PTO5 = ((T5 - Y2T) / T5) * 100
-        TABLA9.SubItems.Add(DIFF_PTO5)
-        TABLA9.SubItems.Add(I5 * MP5)
+        ITEM5.SubItems.Add(DIFF_PTO5)
+        ITEM5.SubItems.Add(I5 * RELACION_TC)
         ' The band is inclusive. An error exactly equal to ±_tolerance still gets
         ' _squareRootSymbol.
         If DIFF_PTO5 > _tolerance Or DIFF_PTO5 < -_tolerance Then
-            TABLA9.SubItems.Add(NOP)
+            ITEM5.SubItems.Add(NOP)
         Else
-            TABLA9.SubItems.Add(_squareRootSymbol)
+            ITEM5.SubItems.Add(_squareRootSymbol)
         End If
 
 
         ' The row goes into the ListView on Form8_PUNTOS through VB's default form instance. Its
         ' columns must follow the order built above.
-        Form8_PUNTOS.ListView1.Items.Add(TABLA9)
+        Form8_PUNTOS.ListView1.Items.Add(ITEM5)
 
     End Sub
 End Class
