@@ -56,20 +56,12 @@ Partial Public Class Form1
         pickup = pkpp * RT
 
         Dim TD As Single
-        Dim td_k As Single
+        Dim PASO As Single
         TD = Val(TextBox2.Text)
 
-        Dim I_k As Single
-        I_k = Val(TextBox4.Text)
+        Dim TI As Single
+        TI = Val(TextBox4.Text)
 
-        Dim xx = Val(Form3_ESCALA.TextBox1.Text)
-        Dim yy = Val(Form3_ESCALA.TextBox2.Text)
-        Dim VV As Single = Val(Form3_ESCALA.TextBox3.Text)
-        Dim SS As Single = Val(Form3_ESCALA.TextBox4.Text)
-        Dim IRel As Single
-        Dim TRel As Single
-        IRel = Val(TextBox7.Text)
-        TRel = Val(TextBox8.Text)
 
         ' Comparing the Single with False converts False to 0, so this is true only when I> is
         ' empty or zero. The default ceiling is applied after scaling, so it is not multiplied by
@@ -80,13 +72,13 @@ Partial Public Class Form1
 
         ' The plotting step is 0.1 for secondary values and 1 for primary values. When Ip is below
         ' 1, the later assignment always overrides both with 0.01.
-        If Ip >= 1 And ValoresSecundariosToolStripMenuItem.Checked = True Then td_k = 0.1
+        If Ip >= 1 And ValoresSecundariosToolStripMenuItem.Checked = True Then PASO = 0.1
         If pickup = False And ValoresPrimariosToolStripMenuItem.Checked = True Then
             pickup = 1000
         End If
-        If Ip >= 1 And ValoresPrimariosToolStripMenuItem.Checked = True Then td_k = 1
+        If Ip >= 1 And ValoresPrimariosToolStripMenuItem.Checked = True Then PASO = 1
         If Ip < 1 Then
-            td_k = 0.01
+            PASO = 0.01
         End If
 
         ' A missing Ip, with or without TD, gets one combined message. Option Compare Text makes
@@ -111,7 +103,7 @@ Partial Public Class Form1
 
         ' A zero I> was already given a default above when a values menu item is checked. So this
         ' rejects a negative I>, or a zero one when neither item is checked.
-        If I_k > 0 And pickup <= 0 Then
+        If TI > 0 And pickup <= 0 Then
             If Label30.Text = "EN" Then
                 MessageBox.Show("Please Correct: The value of I>: CANNOT BE IN { 0 } WHILE THERE IS A VALUE IN TI>", "IMPORTANT", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Else
@@ -148,7 +140,7 @@ Partial Public Class Form1
 
         ' Starting at 1.1 times Ip keeps i at 1.1 or more. This keeps every (i^n - 1) term and the
         ' shifted (i - 0.8), (i - 0.62) and (i - 0.5) terms positive and away from zero.
-        For i1 = Ip * 1.1 To pickup Step td_k
+        For i1 = Ip * 1.1 To pickup Step PASO
 
             ' i is the multiple of the pickup setting. For example, i1 = 220 with Ip = 200 gives i
             ' = 1.1.
@@ -355,13 +347,13 @@ Partial Public Class Form1
         Next
 
 
-        ' I_k is plotted as a time on the Y axis, drawing the instantaneous step as a flat line
+        ' TI is plotted as a time on the Y axis, drawing the instantaneous step as a flat line
         ' from pickup.
-        If I_k > 0 And pickup > 0 Then
+        If TI > 0 And pickup > 0 Then
             ' Points are placed every 1000 up to 10000. For example, a pickup of 500 gives 500,
             ' 1500 and so on up to 9500. A pickup above 10000 adds no points.
             For ii = pickup To 10000 Step 1000
-                Chart1.Series.Item(_seriesIndex).Points.AddXY(ii, I_k)
+                Chart1.Series.Item(_seriesIndex).Points.AddXY(ii, TI)
             Next
         End If
 

@@ -188,7 +188,7 @@ Partial Public Class Form1
 
     Private Sub Chart1_MouseMove(sender As Object, e As MouseEventArgs) Handles Chart1.MouseMove
 
-        Dim PUNTO_DE_LA_NUEVA_SERIE As Integer = CInt(Val(TextBox21.Text))
+        Dim INDICE_SERIE As Integer = Val(TextBox21.Text)
         Dim XY As Point
         XY = New Point(e.X, e.Y)
         Dim YXCERO As Point
@@ -216,8 +216,8 @@ Partial Public Class Form1
         If point.PointIndex > -1 AndAlso point.ChartArea IsNot Nothing Then
             ' #VALX and #VALY are chart keywords that are filled in per point, and {F} formats
             ' them as fixed-point numbers. A relay number with no series of its own sets none.
-            If PUNTO_DE_LA_NUEVA_SERIE >= 0 And PUNTO_DE_LA_NUEVA_SERIE < Chart1.Series.Count Then
-                Chart1.Series(PUNTO_DE_LA_NUEVA_SERIE).ToolTip =
+            If INDICE_SERIE >= 0 And INDICE_SERIE < Chart1.Series.Count Then
+                Chart1.Series(INDICE_SERIE).ToolTip =
                     "I: " & "#VALX{F} Amp" & " , " & "T: " & "#VALY{F} Seg"
             End If
 

@@ -135,7 +135,6 @@ Partial Public Class Form1
         Dim myPen As Pen = New Pen(Drawing.Color.Black, 1)
         Dim vd As Date = Date.Today
         Dim hr As Date = TimeOfDay
-        Dim r As Integer : r = 20
 
         '  x y
         e.Graphics.DrawImage(Form4_RESULT_NUM.PictureBox2.Image, 20, 20, 50, 50)
@@ -155,7 +154,6 @@ Partial Public Class Form1
         Me.Chart1.Series(21).MarkerSize = 2
         ' The rectangle is 570 x 450 starting at (269, 90), just below the header rule at y = 80.
         Me.Chart1.Printing.PrintPaint(e.Graphics, New Rectangle(269, 90, 570, 450))
-        Dim x As Integer = r + 20
         e.Graphics.DrawString("Nombre del Relé:", New Drawing.Font("arial", 9, System.Drawing.FontStyle.Bold), Drawing.Brushes.Black, 10, 90)
         e.Graphics.DrawString(TextBox19.Text, New Drawing.Font("arial", 9, System.Drawing.FontStyle.Bold), Drawing.Brushes.DarkBlue, 115, 90)
         e.Graphics.DrawLine(myPen, 10, 110, 250, 110)
@@ -202,8 +200,6 @@ Partial Public Class Form1
         e.Graphics.DrawString("Ecuación de la Curva:", New Drawing.Font("arial", 9, System.Drawing.FontStyle.Bold), Drawing.Brushes.Black, 15, 430)
         e.Graphics.DrawLine(myPen, 10, 540, 250, 540)
 
-        Dim x1 As Integer = x + 30
-
         ' Sets a fixed 10 rather than saving the previous size, so a different on-screen marker
         ' size set elsewhere is replaced here.
         Me.Chart1.Series(21).MarkerSize = 10
@@ -249,10 +245,7 @@ Partial Public Class Form1
     ''' have at least one title.
     ''' </summary>
     Private Sub ToolStripTextBox1_Click(sender As Object, e As EventArgs) Handles ToolStripTextBox1.Click
-        Dim x As String
-
-        x = ToolStripTextBox1.Text
-        Chart1.Titles(0).Text = x
+        Chart1.Titles(0).Text = ToolStripTextBox1.Text
 
     End Sub
 

@@ -209,12 +209,6 @@ Partial Public Class Form1
         Dim Ix2V2 As Single = Ix2V2_ec * RATIO_Volt
         Dim t1 As Single = Val(TextBox2.Text)
         Dim t2 As Single = Val(TextBox4.Text)
-        Dim ESCALA As Single = Val(Form3_ESCALA.TextBox1.Text)
-        Dim RATIO As Single = Val(Form3_ESCALA.TextBox2.Text)
-        Dim Pickup As Single = Val(Form3_ESCALA.TextBox3.Text)
-        Dim TMS As Single = Val(Form3_ESCALA.TextBox4.Text)
-        Dim Volt_meas As Single = Val(TextBox7.Text)
-        Dim Time_meas As Single = Val(TextBox8.Text)
 
 
         ' An empty second threshold or time falls back to the first stage, giving a single-step

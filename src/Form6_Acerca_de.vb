@@ -1,14 +1,10 @@
 Public Class Form6_Acerca_de
-    Dim Ver As String
-    Dim PcName As String
     Private Sub Form6_Acerca_de_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label3.Text = My.Application.Info.AssemblyName
-        PcName = My.Computer.Name
         ' The registered name shown is this computer's name.
-        Label4.Text = "Registrado para: " & PcName
+        Label4.Text = "Registrado para: " & My.Computer.Name
         Label5.Text = My.Application.Info.Copyright
-        Ver = My.Application.Info.Version.ToString
-        Label6.Text = "VERSION: " & Ver
+        Label6.Text = "VERSION: " & My.Application.Info.Version.ToString
     End Sub
 
     Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click

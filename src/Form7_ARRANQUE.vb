@@ -4,7 +4,7 @@ Public Class Form7_ARRANQUE
     Dim TextBoxArray(4) As TextBox
     Dim LabelArray(4) As Label
     Dim VoltNomBus, VoltRefGRaf As Single
-    Dim Vref As Single
+    Dim RT As Single
     Dim Itotal As Single
     Dim Icarga1 As Single
     Dim Icarga2 As Single
@@ -98,7 +98,7 @@ Public Class Form7_ARRANQUE
         ' Currents are scaled by bus voltage over chart reference voltage, and a zero or blank
         ' voltage is taken as 1 to avoid dividing by zero. For example, 480 V on a 4160 V chart
         ' gives 0.1154, so 100 A plots at about 11.5 A.
-        Vref = VoltNomBus / VoltRefGRaf
+        RT = VoltNomBus / VoltRefGRaf
 
         Dim Icarga(4) As Single
         Itotal = 0
@@ -111,16 +111,16 @@ Public Class Form7_ARRANQUE
             Icarga3 = Val(TextBoxArray(3).Text)
             Icarga4 = Val(TextBoxArray(4).Text)
 
-            Itotal1 = (Icarga1 + Icarga2 + Icarga3 + Icarga4) * Vref
+            Itotal1 = (Icarga1 + Icarga2 + Icarga3 + Icarga4) * RT
 
             IsubTotal = Icarga2 + Icarga3 + Icarga4
             ' Only load 1 carries the starting multiple; loads 2 to 4 add at running current. With
-            ' Imax 6, load 1 at 100 A, the others totalling 50 A and Vref 1, Imax1 is 650 A and
+            ' Imax 6, load 1 at 100 A, the others totalling 50 A and RT 1, Imax1 is 650 A and
             ' Imax2 is about 522 A.
-            Imax1 = (Imax * Icarga1 + IsubTotal) * Vref
-            Imax2 = (Imax * (Icarga1 / 1.27) + IsubTotal) * Vref
-            Imax3 = (Imax * (Icarga1 / 1.75) + IsubTotal) * Vref
-            Imax4 = (Imax * (Icarga1 / 2.33) + IsubTotal) * Vref
+            Imax1 = (Imax * Icarga1 + IsubTotal) * RT
+            Imax2 = (Imax * (Icarga1 / 1.27) + IsubTotal) * RT
+            Imax3 = (Imax * (Icarga1 / 1.75) + IsubTotal) * RT
+            Imax4 = (Imax * (Icarga1 / 2.33) + IsubTotal) * RT
 
         Next I
 
@@ -132,9 +132,9 @@ Public Class Form7_ARRANQUE
 
         ' Exactly 3 uses divisor 2.5; any other value above 2 uses 3.5.
         If Imax = 3 Then
-            Imax5 = (Imax * (Icarga1 / 2.5) + IsubTotal) * Vref
+            Imax5 = (Imax * (Icarga1 / 2.5) + IsubTotal) * RT
         Else
-            Imax5 = (Imax * (Icarga1 / 3.5) + IsubTotal) * Vref
+            Imax5 = (Imax * (Icarga1 / 3.5) + IsubTotal) * RT
         End If
 
         ' This shows the unscaled sum, while the plotted line uses the scaled Itotal1.
