@@ -59,6 +59,8 @@ Partial Public Class Form1
 
     End Sub
     Private Sub VALORES_PRIMARIOS()
+        ValoresPrimariosToolStripMenuItem.Checked = True
+        ValoresPrimariosToolStripMenuItem1.Checked = True
 
         If ValoresPrimariosToolStripMenuItem.CheckState = -1 Then
             ValoresSecundariosToolStripMenuItem.CheckState = CheckState.Unchecked
@@ -109,6 +111,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub VALORES_SECUNDARIOS()
+        ValoresSecundariosToolStripMenuItem.Checked = True
+        ValoresSecundariosToolStripMenuItem1.Checked = True
         If ValoresSecundariosToolStripMenuItem.CheckState = -1 Then
             ValoresPrimariosToolStripMenuItem.CheckState = CheckState.Unchecked
         End If

@@ -16,7 +16,9 @@ Public Class ResultsTests
         Assert.Equal(IecNormal(2, 0.1), CDbl(table.Items(1).SubItems(1).Text), 3)
         Assert.Equal(160, CDbl(table.Items(1).SubItems(2).Text), 3)
 
-        f.ValoresPrimariosToolStripMenuItem.PerformClick()
+        f.ValoresPrimariosToolStripMenuItem1.PerformClick()
+        Assert.True(f.ValoresPrimariosToolStripMenuItem.Checked And f.ValoresPrimariosToolStripMenuItem1.Checked)
+        Assert.False(f.ValoresSecundariosToolStripMenuItem.Checked Or f.ValoresSecundariosToolStripMenuItem1.Checked)
         SetCurve(f, f.RadioButton1, "IEC", "NORMAL INVERSA", "100", "0.1", "200")
         f.ToolStripButton2.PerformClick()
         Assert.Equal(21, table.Items.Count)
